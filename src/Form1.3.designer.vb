@@ -1,0 +1,57 @@
+Partial Class frmKalkulatorWynagrodzeń
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblProcent As System.Windows.Forms.Label
+    Friend WithEvents nmrStopa As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tabOgraniczenie As System.Windows.Forms.TabPage
+    Friend WithEvents rdbPracaWielu As System.Windows.Forms.RadioButton
+    Friend WithEvents grpOświadczenie As System.Windows.Forms.GroupBox
+    Friend WithEvents grpMiesiące As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdbPracaJedna As System.Windows.Forms.RadioButton
+    Friend WithEvents txtStyczeń As System.Windows.Forms.TextBox
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents txtLuty As System.Windows.Forms.TextBox
+    Friend WithEvents txtMarzec As System.Windows.Forms.TextBox
+    Friend WithEvents txtKwiecień As System.Windows.Forms.TextBox
+    Friend WithEvents txtMaj As System.Windows.Forms.TextBox
+    Friend WithEvents txtCzerwiec As System.Windows.Forms.TextBox
+    Friend WithEvents txtLipiec As System.Windows.Forms.TextBox
+    Friend WithEvents txtSierpień As System.Windows.Forms.TextBox
+    Friend WithEvents txtWrzesień As System.Windows.Forms.TextBox
+    Friend WithEvents txtPaździernik As System.Windows.Forms.TextBox
+    Friend WithEvents txtListopad As System.Windows.Forms.TextBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents cmbRok As System.Windows.Forms.ComboBox
+    Friend WithEvents lblSumaRoku As Label
+    Friend WithEvents Label46 As Label
+    Friend WithEvents GroupBox11 As GroupBox
+    Friend WithEvents Label48 As Label
+    Friend WithEvents lblLimit As Label
+    Friend WithEvents lblLimitRoczny As Label
+    Friend WithEvents chbOgraniczenie As CheckBox
+    Friend WithEvents lblPrzekroczenieRóżnica As Label
+    Friend WithEvents Label49 As Label
+    Friend WithEvents lblOgraniczenieMiesięczneTekst As Label
+    Friend WithEvents Label50 As Label
+    Friend WithEvents Label47 As Label
+    Friend WithEvents txtPrzychódDrugiegoPracodawcy As TextBox
+    Friend WithEvents txtSumaWszystkichPracodawców As TextBox
+    Friend WithEvents Label51 As Label
+    Friend WithEvents btnSprawdzFundusze As Button
+    Friend WithEvents lblPodstawChorobowych As Label
+    Friend WithEvents Label52 As Label
+    Friend WithEvents lblPodstawER As Label
+    Friend WithEvents Label54 As Label
+    Friend WithEvents lblKUP As Label
+End Class

@@ -1,0 +1,63 @@
+Partial Class frmKalkulatorWynagrodzeń
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblPodstawaFunduszy As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents lblAktywnyRok As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblPodstawaWypadkowaPracodawcy As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents lblPodstawaERPracodawcy As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents lblKwotaZmniejszającaPodatek As System.Windows.Forms.Label
+    Friend WithEvents lblPodatekHipotetyczny As System.Windows.Forms.Label
+    Friend WithEvents lblHipotetyczny As System.Windows.Forms.Label
+    Friend WithEvents lblZdrowotneOgraniczone As System.Windows.Forms.Label
+    Friend WithEvents lblPodatekOgranicznony As System.Windows.Forms.Label
+    Friend WithEvents lblZdrowotneOdliczOgraniczone As System.Windows.Forms.Label
+    Friend WithEvents lblStawkaPodatku As System.Windows.Forms.Label
+    Friend WithEvents chbPPK As System.Windows.Forms.CheckBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents numPPKPracodawcy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtDodatkowyPrzychod As System.Windows.Forms.TextBox
+    Friend WithEvents numPPKPracownika As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblPodstawaFunduszFEP As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents lblFunduszFEP As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents lblPPKPracownika As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents lblPPKPracodawcy As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents chbPPKDobrowolne As System.Windows.Forms.CheckBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents txtDodatkowyZUS As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox21 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdbNiepelny As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbPelen As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents chbZdrowotne As System.Windows.Forms.CheckBox
+    Friend WithEvents chbEmerytalneRentowe As System.Windows.Forms.CheckBox
+    Friend WithEvents chbChorobowe As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdbCywilnoprawna As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbPraca As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtKUPRzeczywiste As System.Windows.Forms.TextBox
+    Friend WithEvents rdbMiejscowy As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbBrak As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbZamiejscowy As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents chbKwotaZmniejszająca As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdbStawka32 As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbStawka17 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class frmKalkulatorWynagrodzeń
+    Inherits System.Windows.Forms.Form
+
+End Class
