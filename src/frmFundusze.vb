@@ -43,7 +43,7 @@ Public Class frmFundusze
         'Wyznaczanie bieżącej daty:
         Dim Rok As Integer = Year(Today)
         Dim Miesiąc As Integer = Month(Today)      'Zmienne na miesiąc, dzień, rok - do wypisywania na label bez wykorzystania numerycznej wartości godziny
-        Dim Dzień As Integer = Day(Today)
+        Dim Dzień As Integer = DateAndTime.Day(Today)
 
         ' Genitive month names, as read after a day number: 5 gives "5 maja".
         Select Case Miesiąc     'Przypisanie nazwy miesiąca
@@ -216,7 +216,7 @@ Public Class frmFundusze
         ' = -8, so the Select lowers it to 40 completed years.
         intWiekLat = CInt(DateDiff(DateInterval.Year, DataUrodzenia, DataDziś))
         intWiekMiesięcy = Month(DataDziś) - Month(DataUrodzenia)
-        intWiekDni = Day(DataDziś) - Day(DataUrodzenia)
+        intWiekDni = DateAndTime.Day(DataDziś) - DateAndTime.Day(DataUrodzenia)
 
         Select Case intWiekMiesięcy
             Case Is > 0
@@ -344,7 +344,7 @@ Public Class frmFundusze
     ''' <summary>
     ''' Any change of the chosen date reruns the whole fund decision for the current PESEL.
     ''' </summary>
-    Private Sub dtpWyliczenie_TextChanged(sender As Object, e As System.EventArgs) Handles dtpWyliczenie.TextChanged
+    Private Sub dtpWyliczenie_TextChanged(sender As Object, e As System.EventArgs) Handles dtpWyliczenie.ValueChanged
         If txtPesel.Text = "" Then
             MsgBox("Wprowadź najpierw numer Pesel!")
             Exit Sub
@@ -369,7 +369,7 @@ Public Class frmFundusze
             DataWyliczenie = dtpWyliczenie.Text
             intWiekLatWyliczenie = CInt(DateDiff(DateInterval.Year, DataUrodzenia, DataWyliczenie))
             intWiekMiesięcyWyliczenie = Month(DataWyliczenie) - Month(DataUrodzenia)
-            intWiekDniWyliczenie = Day(DataWyliczenie) - Day(DataUrodzenia)
+            intWiekDniWyliczenie = DateAndTime.Day(DataWyliczenie) - DateAndTime.Day(DataUrodzenia)
 
             ' After this Select, intWiekLatWyliczenie again holds the raw DateDiff count of year
             ' boundaries, not completed years. Only the "< 0" branch lowers it, and it is raised

@@ -1,0 +1,89 @@
+''' <summary>
+''' Lista płac bieżącego wyliczenia: kwoty, które Wylicz zostawia w module Zmienne, razem z nazwą
+''' pracownika i pracodawcy. "Drukuj" drukuje ją na drukarce wybranej przez użytkownika.
+''' </summary>
+Public Class frmWydruk
+
+    ''' <summary>
+    ''' Kwoty są odczytywane przy każdym otwarciu, więc po Zamknij kolejny "Wydruk LP" pokazuje
+    ''' wyliczenie zrobione w międzyczasie.
+    ''' </summary>
+    Private Sub frmWydruk_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        'Nazwy zapamiętane z poprzedniego wydruku
+        txtPracownik.Text = strPracownik
+        txtPracodawca.Text = strPracodawca
+
+        'Pracownik
+        lblBrutto.Text = Format(dblBrutto, "n2").ToString
+        lblWynagrodzenieChorobowe.Text = Format(dblWynagrodzenieChorobowe, "n2").ToString
+        lblEmerytalne.Text = Format(dblUbezpieczenieEmerytalne, "n2").ToString
+        lblRentowe.Text = Format(dblUbezpieczenieRentowe, "n2").ToString
+        lblChorobowe.Text = Format(dblUbezpieczenieChorobowe, "n2").ToString
+        lblZdrowotne.Text = Format(dblUbezpieczenieZdrowotne, "n2").ToString
+        lblKUP.Text = Format(dblKwotaKUP, "n2").ToString
+        lblDochód.Text = Format(dblDochod, "n2").ToString
+        lblZaliczka.Text = Format(dblPDOFDoZaplaty, "n2").ToString
+        lblPPKPracownika.Text = Format(dblPPKPracownika, "n2").ToString
+        lblNetto.Text = Format(dblNetto, "n2").ToString
+
+        'Pracodawca - łączne koszty liczone tak jak lblKosztyRazem w oknie głównym
+        lblEmerytalnePracod.Text = Format(dblUbezpieczenieEmerytalnePr, "n2").ToString
+        lblRentowePracod.Text = Format(dblUbezpieczenieRentowePr, "n2").ToString
+        lblWypadkowe.Text = Format(dblUbezpieczenieWypadkowe, "n2").ToString
+        lblFunduszPracy.Text = Format(dblFunduszPracy, "n2").ToString
+        lblFGŚP.Text = Format(dblFGSP, "n2").ToString
+        lblFunduszFEP.Text = Format(dblFEP, "n2").ToString
+        lblPPKPracodawcy.Text = Format(dblPPKPracodawcy, "n2").ToString
+        lblKosztyRazem.Text = Format(Math.Round(dblBrutto + dblUbezpieczenieEmerytalnePr + dblUbezpieczenieRentowePr + dblUbezpieczenieWypadkowe + dblFunduszPracy + dblFGSP + dblFEP + dblPPKPracodawcy, 2, MidpointRounding.AwayFromZero), "n2").ToString
+    End Sub
+
+    Private Sub txtPracownik_TextChanged(sender As Object, e As EventArgs) Handles txtPracownik.TextChanged
+        strPracownik = txtPracownik.Text
+    End Sub
+
+    Private Sub txtPracodawca_TextChanged(sender As Object, e As EventArgs) Handles txtPracodawca.TextChanged
+        strPracodawca = txtPracodawca.Text
+    End Sub
+
+    Private Sub btnDrukuj_Click(sender As Object, e As EventArgs) Handles btnDrukuj.Click
+        'Wybór drukarki, a po OK wydruk
+        dlgDrukarka.Document = pdListaPlac
+        If dlgDrukarka.ShowDialog() = DialogResult.OK Then
+            pdListaPlac.Print()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Jedna strona: tytuł, nazwy, a pod nimi wiersze tblLista w kolejności z okna, opis z lewej i
+    ''' kwota wyrównana do prawej.
+    ''' </summary>
+    Private Sub pdListaPlac_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles pdListaPlac.PrintPage
+        Dim fntTytuł As New Font(Me.Font.FontFamily, 14, FontStyle.Bold)
+        Dim fntTekst As New Font(Me.Font.FontFamily, 10)
+        Dim sfKwota As New StringFormat With {.Alignment = StringAlignment.Far}
+        Dim intX As Integer = e.MarginBounds.Left
+        Dim intY As Integer = e.MarginBounds.Top
+
+        e.Graphics.DrawString("Lista płac", fntTytuł, Brushes.Black, intX, intY)
+        intY += 40
+        e.Graphics.DrawString("Pracownik: " & txtPracownik.Text, fntTekst, Brushes.Black, intX, intY)
+        intY += 20
+        e.Graphics.DrawString("Pracodawca: " & txtPracodawca.Text, fntTekst, Brushes.Black, intX, intY)
+        intY += 40
+
+        For intWiersz As Integer = 0 To tblLista.RowCount - 1
+            Dim ctlOpis As Control = tblLista.GetControlFromPosition(0, intWiersz)
+            Dim ctlKwota As Control = tblLista.GetControlFromPosition(1, intWiersz)
+            e.Graphics.DrawString(ctlOpis.Text, fntTekst, Brushes.Black, intX, intY)
+            If ctlKwota IsNot Nothing Then
+                e.Graphics.DrawString(ctlKwota.Text, fntTekst, Brushes.Black, intX + 350, intY, sfKwota)
+            End If
+            intY += 22
+        Next
+    End Sub
+
+    Private Sub btnZamknij_Click(sender As Object, e As EventArgs) Handles btnZamknij.Click
+        Me.Close()
+    End Sub
+
+End Class
