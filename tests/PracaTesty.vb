@@ -120,4 +120,38 @@ Public Class PracaTesty
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' "Zakończ" wykonuje End, które kończy cały proces, więc przycisk jest klikany w procesie
+    ''' potomnym: powłoce csharp z Mono, uruchomionej w katalogu programu.
+    ''' </summary>
+    <Fact>
+    Sub Zakoncz_konczy_program_kodem_zero()
+        Dim strKatalog = AppDomain.CurrentDomain.BaseDirectory
+        Dim strSkrypt = IO.Path.Combine(IO.Path.GetTempPath(), "zakoncz.cs")
+        IO.File.WriteAllText(strSkrypt,
+            "using System.Windows.Forms;" & vbLf &
+            "var f = (Form)Activator.CreateInstance(System.Reflection.Assembly.LoadFrom(""Kalkulatorwynagrodze.exe"").GetType(""Kalkulator_wynagrodzeń.frmKalkulatorWynagrodzeń""));" & vbLf &
+            "f.Show(); Application.DoEvents(); Console.WriteLine(""PRZED_KLIKNIECIEM"");" & vbLf &
+            "((Button)f.Controls.Find(""BtnZakończ"", true)[0]).PerformClick();" & vbLf &
+            "Console.WriteLine(""PO_KLIKNIECIU"");" & vbLf)
+        Dim psi As New ProcessStartInfo("csharp", "-r:Kalkulatorwynagrodze.exe -r:System.Windows.Forms """ & strSkrypt & """") With {
+            .WorkingDirectory = strKatalog, .UseShellExecute = False,
+            .RedirectStandardOutput = True, .RedirectStandardError = True}
+        psi.EnvironmentVariables("MONO_PATH") = strKatalog
+        Using proc = Process.Start(psi)
+            Dim zadWyjscie = proc.StandardOutput.ReadToEndAsync()
+            Dim zadBledy = proc.StandardError.ReadToEndAsync()
+            If Not proc.WaitForExit(60000) Then
+                proc.Kill()
+                Throw New TimeoutException("Zakończ nie zakończył programu")
+            End If
+            Dim strWyjscie = zadWyjscie.Result & zadBledy.Result
+            Assert.Equal(0, proc.ExitCode)
+            Assert.Contains("PRZED_KLIKNIECIEM", strWyjscie)
+            Assert.DoesNotContain("PO_KLIKNIECIU", strWyjscie)
+            Assert.DoesNotContain("Exception", strWyjscie)
+            Assert.DoesNotContain("error", strWyjscie)
+        End Using
+    End Sub
+
 End Class
