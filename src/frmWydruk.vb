@@ -26,7 +26,7 @@ Public Class frmWydruk
         lblPPKPracownika.Text = Format(dblPPKPracownika, "n2").ToString
         lblNetto.Text = Format(dblNetto, "n2").ToString
 
-        'Pracodawca - łączne koszty liczone tak jak lblKosztyRazem w oknie głównym
+        'Pracodawca - łączne koszty przepisane z okna głównego, gdzie liczy je Wylicz
         lblEmerytalnePracod.Text = Format(dblUbezpieczenieEmerytalnePr, "n2").ToString
         lblRentowePracod.Text = Format(dblUbezpieczenieRentowePr, "n2").ToString
         lblWypadkowe.Text = Format(dblUbezpieczenieWypadkowe, "n2").ToString
@@ -34,7 +34,7 @@ Public Class frmWydruk
         lblFGŚP.Text = Format(dblFGSP, "n2").ToString
         lblFunduszFEP.Text = Format(dblFEP, "n2").ToString
         lblPPKPracodawcy.Text = Format(dblPPKPracodawcy, "n2").ToString
-        lblKosztyRazem.Text = Format(Math.Round(dblBrutto + dblUbezpieczenieEmerytalnePr + dblUbezpieczenieRentowePr + dblUbezpieczenieWypadkowe + dblFunduszPracy + dblFGSP + dblFEP + dblPPKPracodawcy, 2, MidpointRounding.AwayFromZero), "n2").ToString
+        lblKosztyRazem.Text = frmKalkulatorWynagrodzeń.lblKosztyRazem.Text
     End Sub
 
     Private Sub txtPracownik_TextChanged(sender As Object, e As EventArgs) Handles txtPracownik.TextChanged
