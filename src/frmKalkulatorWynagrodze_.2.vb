@@ -505,8 +505,8 @@ nowepetla:
 
         Wylicz()
     End Sub
-    Private Sub tabPracownik_Enter(sender As Object, e As EventArgs) Handles tabPracownik.Enter
-        txtBrutto.Select()
+    Private Sub tabPracownik_Enter(sender As Object, e As EventArgs) Handles tabTab.SelectedIndexChanged
+        If tabTab.SelectedTab Is tabPracownik Then txtBrutto.Select()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnSprawdzFundusze.Click

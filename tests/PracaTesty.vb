@@ -51,23 +51,31 @@ Public Class PracaTesty
         WOknie(Sub(frm)
                    Wpisz(frm.txtBrutto, "6000")
                    ' Wynagrodzenie chorobowe: bez składek społecznych, ale w zdrowotnym, PIT i netto
-                   frm.txtWynagrodzenieChorobowe.Text = "1000"
+                   Kliknij(frm.txtWynagrodzenieChorobowe)
+                   Wpisz(frm.txtWynagrodzenieChorobowe, "1000")
                    Assert.Equal(Zl("6 000,00"), frm.lblPodstawER.Text)
                    Assert.Equal(Zl("6 177,40"), frm.lblPodstawaZdrowotnego.Text)
                    Assert.Equal(Zl("5 927"), frm.lblDochód.Text)
                    frm.txtWynagrodzenieChorobowe.Text = ""
 
                    ' Dodatkowa podstawa ZUS: składki i PIT rosną, do wypłaty nie wchodzi
-                   frm.txtDodatkowyZUS.Text = "1000"
+                   Kliknij(frm.txtDodatkowyZUS)
+                   Wpisz(frm.txtDodatkowyZUS, "1000")
                    Assert.Equal(Zl("7 000,00"), frm.lblPodstawER.Text)
                    Assert.Equal(Zl("5 790"), frm.lblDochód.Text)
                    frm.txtDodatkowyZUS.Text = ""
 
                    ' Dodatkowy przychód: tylko do PIT
-                   frm.txtDodatkowyPrzychod.Text = "1000"
+                   Kliknij(frm.txtDodatkowyPrzychod)
+                   Wpisz(frm.txtDodatkowyPrzychod, "1000")
                    Assert.Equal(Zl("6 000,00"), frm.lblPodstawER.Text)
                    Assert.Equal(Zl("5 927"), frm.lblDochód.Text)
                    Assert.Equal(Zl("4 148,43"), frm.txtNetto.Text)
+
+                   ' Powrót na zakładkę Pracownik stawia kursor w wynagrodzeniu zasadniczym
+                   frm.tabTab.SelectedTab = frm.tabPracodawca
+                   frm.tabTab.SelectedTab = frm.tabPracownik
+                   Assert.True(frm.txtBrutto.Focused)
                End Sub)
     End Sub
 

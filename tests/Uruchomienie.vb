@@ -81,10 +81,12 @@ Module Uruchomienie
 
     ''' <summary>
     ''' Pisanie z klawiatury: każdy znak przechodzi przez KeyPress pola, a wstawiany jest tylko
-    ''' wtedy, gdy obsługa go nie odrzuciła (tak jak przy WM_CHAR).
+    ''' wtedy, gdy obsługa go nie odrzuciła (tak jak przy WM_CHAR). Klawisze trafiają tylko do
+    ''' pola z fokusem, więc pole musi go mieć po Focus() (jak po kliknięciu w nie).
     ''' </summary>
     Sub Wpisz(txt As TextBox, strZnaki As String)
         txt.Focus()
+        Assert.True(txt.Focused, "Fokus nie jest w polu " & txt.Name)
         For Each c As Char In strZnaki
             Dim e As New KeyPressEventArgs(c)
             GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(txt, {e})
