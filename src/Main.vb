@@ -457,8 +457,9 @@ Partial Public Class frmKalkulatorWynagrodzeń
             End If
             ' The label texts written earlier in this pass act as flags here. When either holds
             ' text, the shown rate becomes the real contributions divided by the uncapped base, so
-            ' this depends on those labels being set before this point.
-            If lblOgraniczenieChorobowa.Text <> "" Or lblOgraniczoneEmerytRent.Text <> "" Then
+            ' this depends on those labels being set before this point. Without a base the
+            ' nominal rate stays.
+            If (lblOgraniczenieChorobowa.Text <> "" Or lblOgraniczoneEmerytRent.Text <> "") And dblBrutto + dblDodatkowyZUS <> 0 Then
                 dbl = (dblUbezpieczenieEmerytalne + dblUbezpieczenieRentowe + dblUbezpieczenieChorobowe) / (dblBrutto + dblDodatkowyZUS) * 100
             End If
             lblProcent.Text = Math.Round(dbl, 2, MidpointRounding.AwayFromZero) & "%  podstawy"

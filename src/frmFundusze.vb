@@ -189,12 +189,15 @@ Public Class frmFundusze
 
         Integer.TryParse(strRok, intRok)
 
-        If intDzień <> 0 And intMiesiąc <> 0 And intRok >= 0 Then
+        ' The year and day digits go into the date text below as they stand, so both must be digits.
+        If intDzień <> 0 And intMiesiąc <> 0 And intRok >= 0 And strRok & strDzień Like "####" Then
             ' The label keeps the PESEL day digits with their leading zero, e.g. "05 maja 1984
             ' r.". IntXXWiek supplies the century prefix.
             LblDataUrodzenia.Text = strDzień & " " & strMiesiącSłownie & " " & IntXXWiek.ToString("n0") & strRok & " " & "r."
         Else
+            MsgBox(msg)
             ZerowaniePesel()
+            Exit Function
         End If
 
         ' The tenth digit encodes sex: even for a woman, odd for a man. Mod 2 reduces it to 0 or
@@ -231,8 +234,14 @@ Public Class frmFundusze
                     LblWiek.Text = "Ukończone lat: " & intWiekLat
                 Else
                     ' intWiekLat keeps the completed years, while the label shows the year in
-                    ' progress, intWiekLat + 1.
+                    ' progress, intWiekLat + 1. A birthday later in the current month of the
+                    ' current year gives -1, and the PESEL is rejected as in the case below.
                     intWiekLat = intWiekLat - 1
+                    If intWiekLat < 0 Then
+                        MsgBox("Niepoprawny Pesel. Taka osoba się jeszcze nie urodziła!")
+                        ZerowaniePesel()
+                        Exit Function
+                    End If
                     LblWiek.Text = "Nieukończone lat: " & intWiekLat + 1
                 End If
             Case Is < 0
@@ -600,6 +609,7 @@ Public Class frmFundusze
                 ' Case intSygnał, so the description line after the If is skipped.
                 If DataWyliczenie < DataOgraniczenie Then
                     MsgBox("Ograniczenie poboru składek na Fundusz Pracy i FGŚP za skierowane osoby bezrobotne obowiązuje dopiero od 27 maja 2014 r.")
+                    intSygnał = 4
                     chbUrlop.Checked = False
                     chbZatrudnienieUP.Checked = False
                     chbBezrobotna.Checked = False
@@ -756,7 +766,8 @@ Public Class frmFundusze
     ''' <summary>
     ''' First day of the exemption for a woman is the 55th birthday itself when it falls on the 1st,
     ''' otherwise the 1st of the next month. Born on the 15th of March: AddYears(55) gives 15 March,
-    ''' AddMonths(1) gives 15 April, and AddDays(-15 + 1) gives 1 April.
+    ''' AddMonths(1) gives 15 April, and AddDays(-15 + 1) gives 1 April. The day is taken from the
+    ''' shifted date, since AddMonths turns 31 January into 28 February.
     ''' </summary>
     Function WpisDat()
         If strDzień = 1 Then
@@ -764,7 +775,7 @@ Public Class frmFundusze
         Else
             DataWiek5560 = DataUrodzenia.AddYears(55)
             DataWiek5560 = DataWiek5560.AddMonths(1)
-            DataWiek5560 = DataWiek5560.AddDays((-intDzień) + 1)
+            DataWiek5560 = DataWiek5560.AddDays((-DataWiek5560.Day) + 1)
         End If
     End Function
 
@@ -777,7 +788,7 @@ Public Class frmFundusze
         Else
             DataWiek5560 = DataUrodzenia.AddYears(60)
             DataWiek5560 = DataWiek5560.AddMonths(1)
-            DataWiek5560 = DataWiek5560.AddDays((-intDzień) + 1)
+            DataWiek5560 = DataWiek5560.AddDays((-DataWiek5560.Day) + 1)
         End If
     End Function
 

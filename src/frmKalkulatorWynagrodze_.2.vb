@@ -198,6 +198,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
         txtBrutto.Clear()
 
         Dim i As Integer = 0
+        Dim intPonowienie As Integer = 0
         test = InputBox("Podaj kwotę wynagrodzenia netto:", "Wynagrodzenie netto")
 
         If test = "" Then
@@ -231,13 +232,13 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
                     Else
                         ' The requested amount is kept in KwotaOczekiwana. Nothing in the loop
-                        ' body assigns it or dblNetto, so the loop can only end through the values
-                        ' that Wylicz() leaves behind.
+                        ' body assigns it or dblNetto, so the loop ends through the values that
+                        ' Wylicz() leaves behind or after a second round of 200 steps.
                         KwotaOczekiwana = dblNetto
                         Wylicz()
 
                         ' The tolerance of 0.001 is below the smallest step of 0.01, so the loop
-                        ' stops only on a match to the grosz.
+                        ' stops on a match to the grosz or after the second round.
                         Do Until KwotaOczekiwana > dblNetto - 0.001 And KwotaOczekiwana < dblNetto + 0.001
 
                             ' The step shrinks with the gap, coarse to fine. A gap of 2,345.67
@@ -320,8 +321,12 @@ nowepetla:
                             Else
 
                                 ' After 200 steps without a match, gross is raised by 10 without
-                                ' recalculating and the counter restarts. The search then resumes
-                                ' from that point instead of ending.
+                                ' recalculating and the counter restarts, so the search comes back
+                                ' to the amount from above. If that round ends without a match as
+                                ' well, no gross nearby gives the net to the grosz and the search
+                                ' stops at the gross reached.
+                                If intPonowienie = 1 Then Exit Do
+                                intPonowienie = 1
                                 Double.TryParse(dblBrutto + 10, dblBrutto)
 
                                 i = 0
@@ -347,9 +352,12 @@ nowepetla:
         If chbEmerytalneRentowe.Checked = True Then
 
         Else
-            ' Setting Checked from code raises no Click. PrzełącznikOgraniczenia does not run
-            ' here, and the caps tab stays as it is.
-            chbOgraniczenie.Checked = False
+            ' Setting Checked from code raises no Click, so PrzełącznikOgraniczenia is called
+            ' here to hide the caps tab and bring back the simulation tab.
+            If chbOgraniczenie.Checked = True Then
+                chbOgraniczenie.Checked = False
+                PrzełącznikOgraniczenia()
+            End If
         End If
 
         Wylicz()
@@ -432,8 +440,9 @@ nowepetla:
 
             Else
 
-                ' Here the simulation tab comes back only when dblBrutto is 9000 or less.
-                If dblBrutto > 9000 Then
+                ' As in txtBrutto_TextChanged, the simulation tab comes back only when gross and
+                ' sick pay together are 9000 or less.
+                If dblBrutto + dblWynagrodzenieChorobowe > 9000 Then
 
                 Else
                     tabTab.Controls.Add(tabSymulacja)
@@ -579,10 +588,10 @@ nowepetla:
                 End If
 
             End If
-            ' Once two digits follow the separator, every key but Backspace is refused wherever
-            ' the caret is. "12,34" cannot become "112,34" without deleting first.
+            ' Once two digits follow the separator, a key typed after the separator is refused
+            ' unless it replaces a selection. "12,34" can still become "112,34".
             If thet.Text.IndexOf(",") <> -1 Then
-                If thet.Text.Length >= thet.Text.IndexOf(",") + 3 Then
+                If thet.Text.Length >= thet.Text.IndexOf(",") + 3 And thet.SelectionStart > thet.Text.IndexOf(",") And thet.SelectionLength = 0 Then
                     e.Handled = True
                 End If
             End If
@@ -613,7 +622,7 @@ nowepetla:
                 End If
             End If
             If thet.Text.IndexOf(".") <> -1 Then
-                If thet.Text.Length >= thet.Text.IndexOf(".") + 3 Then
+                If thet.Text.Length >= thet.Text.IndexOf(".") + 3 And thet.SelectionStart > thet.Text.IndexOf(".") And thet.SelectionLength = 0 Then
                     e.Handled = True
                 End If
             End If

@@ -721,9 +721,9 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
                 Dim dblSkładnikB As Double
 
-                ' Brutto for the table includes sick pay and is rounded to whole units, unlike the
-                ' other columns. For example, 4,999.50 plus 0 shows as 5,000.00.
-                dblSkładnikB = Math.Round(dblBrutto + dblWynagrodzenieChorobowe, 0, MidpointRounding.AwayFromZero)
+                ' Brutto for the table includes sick pay and is rounded to 2 places like the other
+                ' columns. For example, 4,999.50 plus 0 shows as 4,999.50.
+                dblSkładnikB = Math.Round(dblBrutto + dblWynagrodzenieChorobowe, 2, MidpointRounding.AwayFromZero)
 
                 myControlsB(0).Text = Format(dblSkładnikB, "n2").ToString
             End If

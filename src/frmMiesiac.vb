@@ -221,6 +221,7 @@ Public Class frmMiesiac
     ''' <summary>
     ''' Filters typing in both numeric fields. Backspace is tested first, so none of the limits
     ''' below can block deleting. The other branch uses "." when the culture separator is not ",".
+    ''' Hours are whole numbers, so their field takes no separator.
     ''' </summary>
     Private Sub txtText_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtIlośćGodzinPrzepracowanych.KeyPress, txtWynagrodzenieStałe.KeyPress
         'Czynności po wprowadzeniu z klawiatury znaków do pola tekstowego
@@ -292,16 +293,16 @@ Public Class frmMiesiac
             '(EN) If le point is different from -1 and we reached the 3rd character
             'then stop writing
             If temp.Text.IndexOf(",") <> -1 Then
-                ' Once two digits follow the separator, every further key is refused wherever the
-                ' caret is. For "12,34" the separator is at index 2 and the length 5 reaches 2 +
-                ' 3.
-                If temp.Text.Length >= temp.Text.IndexOf(",") + 3 Then
+                ' Once two digits follow the separator, a further key after it is refused unless
+                ' it replaces a selection. For "12,34" the separator is at index 2 and the length
+                ' 5 reaches 2 + 3.
+                If temp.Text.Length >= temp.Text.IndexOf(",") + 3 And temp.SelectionStart > temp.Text.IndexOf(",") And temp.SelectionLength = 0 Then
                     e.Handled = True
                 End If
             End If
             ' Now only allow digits and the decimal separator
 
-            If Char.IsDigit(e.KeyChar) Or e.KeyChar = "," Then
+            If Char.IsDigit(e.KeyChar) Or e.KeyChar = "," And temp IsNot txtIlośćGodzinPrzepracowanych Then
                 ' Digits and the separator get through because Handled is left False. The call
                 ' only passes the event to the form's own OnKeyPress.
                 MyBase.OnKeyPress(e)
@@ -345,13 +346,13 @@ Public Class frmMiesiac
             If temp.Text.IndexOf(".") <> -1 Then
                 ' The same two-decimal limit as the "," branch. For "7.50" the length 4 reaches 1
                 ' + 3.
-                If temp.Text.Length >= temp.Text.IndexOf(".") + 3 Then
+                If temp.Text.Length >= temp.Text.IndexOf(".") + 3 And temp.SelectionStart > temp.Text.IndexOf(".") And temp.SelectionLength = 0 Then
                     e.Handled = True
                 End If
             End If
             'Teraz dla (dowolnego) rozdzielacza dziesiatkowego
             'Pozwalaj tylko cyfry i rozdzielacze dziesiątkowe
-            If Char.IsDigit(e.KeyChar) Or e.KeyChar = "," Or e.KeyChar = "." Then
+            If Char.IsDigit(e.KeyChar) Or (e.KeyChar = "," Or e.KeyChar = ".") And temp IsNot txtIlośćGodzinPrzepracowanych Then
                 ' "," is still let through here, but any "," key was already changed to "." above.
                 MyBase.OnKeyPress(e)
             Else

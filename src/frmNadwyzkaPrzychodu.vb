@@ -2,9 +2,11 @@ Public Class frmNadwyzkaPrzychodu
 
     Private Sub btnZatwierdz_Click(sender As System.Object, e As System.EventArgs) Handles btnZatwierdz.Click
         If txtPrzychodZwolniony.Text <> "" Then
-            ' CDbl parses with the current culture, so this relies on the KeyPress handler having
-            ' turned either separator key into the culture's own separator.
-            dblDotychczasowyPrzychod = Math.Round(CDbl(txtPrzychodZwolniony.Text), 2, MidpointRounding.AwayFromZero)
+            ' TryParse reads the current culture, so this relies on the KeyPress handler having
+            ' turned either separator key into the culture's own separator. Pasted text that is
+            ' not a number gives 0.
+            Double.TryParse(txtPrzychodZwolniony.Text, dblDotychczasowyPrzychod)
+            dblDotychczasowyPrzychod = Math.Round(dblDotychczasowyPrzychod, 2, MidpointRounding.AwayFromZero)
         Else
             dblDotychczasowyPrzychod = Math.Round(0, 2, MidpointRounding.AwayFromZero)
         End If
@@ -90,9 +92,9 @@ Public Class frmNadwyzkaPrzychodu
             End If
 
             ' Two decimals at most. For "12,34" the separator index is 2 and the length is 5, so
-            ' further keys are blocked.
+            ' further keys after the separator are blocked unless they replace a selection.
             If Not strTekst.Text.IndexOf(",") = -1 Then
-                If Not strTekst.Text.Length < strTekst.Text.IndexOf(",") + 3 Then
+                If Not strTekst.Text.Length < strTekst.Text.IndexOf(",") + 3 And strTekst.SelectionStart > strTekst.Text.IndexOf(",") And strTekst.SelectionLength = 0 Then
                     e.Handled = True
                 End If
             End If
@@ -128,7 +130,7 @@ Public Class frmNadwyzkaPrzychodu
             End If
 
             If Not strTekst.Text.IndexOf(".") = -1 Then
-                If Not strTekst.Text.Length < strTekst.Text.IndexOf(".") + 3 Then
+                If Not strTekst.Text.Length < strTekst.Text.IndexOf(".") + 3 And strTekst.SelectionStart > strTekst.Text.IndexOf(".") And strTekst.SelectionLength = 0 Then
                     e.Handled = True
                 End If
             End If
@@ -144,7 +146,8 @@ Public Class frmNadwyzkaPrzychodu
 
     Private Sub txtPrzychodZwolniony_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtPrzychodZwolniony.TextChanged
         If txtPrzychodZwolniony.Text <> "" Then
-            dblDotychczasowyPrzychod = Math.Round(CDbl(txtPrzychodZwolniony.Text), 2, MidpointRounding.AwayFromZero)
+            Double.TryParse(txtPrzychodZwolniony.Text, dblDotychczasowyPrzychod)
+            dblDotychczasowyPrzychod = Math.Round(dblDotychczasowyPrzychod, 2, MidpointRounding.AwayFromZero)
         Else
             dblDotychczasowyPrzychod = Math.Round(0, 2, MidpointRounding.AwayFromZero)
         End If

@@ -32,6 +32,9 @@ Public Class DialogiTesty
                    Dim lstKomunikaty = ZDialogami(Sub() Wpisz(frmMiesiac.txtIlośćGodzinPrzepracowanych, "153"))
                    Assert.Contains("nie może być większa", lstKomunikaty(0))
                    Assert.Equal("", frmMiesiac.txtIlośćGodzinPrzepracowanych.Text)
+                   ' Godziny są liczbą całkowitą: separator nie wchodzi do pola
+                   Wpisz(frmMiesiac.txtIlośćGodzinPrzepracowanych, "12,5")
+                   Assert.Equal("125", frmMiesiac.txtIlośćGodzinPrzepracowanych.Text)
 
                    lstKomunikaty = ZDialogami(Sub() frmMiesiac.btnZatwierdz.PerformClick())
                    Assert.Contains("Wprowadź pełne dane", lstKomunikaty(0))

@@ -33,6 +33,8 @@ Public Class Do26PPKLimitTesty
                    ZDialogami(Sub() frm.chbPrzekroczenieLimitu.Checked = True,
                               Sub(f)
                                   Dim frmNadwyzka = DirectCast(f, frmNadwyzkaPrzychodu)
+                                  ' Wklejony tekst, który nie jest kwotą, liczy się jako 0
+                                  frmNadwyzka.txtPrzychodZwolniony.Text = "abc"
                                   lstKomunikaty = ZDialogami(Sub() frmNadwyzka.btnZatwierdz.PerformClick())
                                   frmNadwyzka.BtnZakończ.PerformClick()
                               End Sub)

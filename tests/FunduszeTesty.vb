@@ -50,7 +50,7 @@ Public Class FunduszeTesty
                    Assert.Contains("jeszcze nie urodziła", lstUrodzenie(0))
                    Assert.Equal("", frmFundusze.txtPesel.Text)
 
-                   For Each strPesel In {"85023012345", "99250112345", "8502301234"}
+                   For Each strPesel In {"85023012345", "99250112345", "8502301234", "ab010112345"}
                        Dim lstKomunikaty = ZDialogami(Sub() Pesel(frmFundusze, strPesel))
                        Assert.Single(lstKomunikaty)
                        Assert.Equal("", frmFundusze.txtPesel.Text)
@@ -76,6 +76,13 @@ Public Class FunduszeTesty
                    frmFundusze.dtpWyliczenie.Value = New Date(2015, 3, 5)
                    Assert.Equal("brak", frmFundusze.LblFunduszPracy.Text)
                    Assert.Equal("od:  " & New Date(2015, 3, 1).ToShortDateString(), frmFundusze.lblOd.Text)
+
+                   ' Urodziny 31 stycznia: zwolnienie od 1 lutego, dla kobiety i dla mężczyzny
+                   Pesel(frmFundusze, "70013101248")
+                   frmFundusze.dtpWyliczenie.Value = New Date(2025, 2, 10)
+                   Assert.Equal("od:  " & New Date(2025, 2, 1).ToShortDateString(), frmFundusze.lblOd.Text)
+                   Pesel(frmFundusze, "65013101257")
+                   Assert.Equal("od:  " & New Date(2025, 2, 1).ToShortDateString(), frmFundusze.lblOd.Text)
                End Sub)
     End Sub
 
@@ -105,6 +112,13 @@ Public Class FunduszeTesty
                    Pesel(frmFundusze, "95051501251")
                    Assert.Equal("od początku kwietnia 2021 r.", frmFundusze.lblOd.Text)
                    Assert.Equal("do końca marca 2022 r.", frmFundusze.lblDo.Text)
+
+                   ' Data przed 27 maja 2014 odznacza kryterium; kolejny PESEL liczy się już bez niego
+                   Dim lstKomunikaty = ZDialogami(Sub() frmFundusze.dtpWyliczenie.Value = New Date(2013, 3, 10))
+                   Assert.Contains("27 maja 2014", lstKomunikaty(0))
+                   Assert.False(frmFundusze.chbBezrobotna.Checked)
+                   Assert.Empty(ZDialogami(Sub() Pesel(frmFundusze, "95051501251")))
+                   Assert.Equal("95051501251", frmFundusze.txtPesel.Text)
                End Sub)
     End Sub
 

@@ -52,6 +52,11 @@ Public Class PracodawcaSymulacjaTesty
                    frm.cmbOd.SelectedIndex = 6
                    Assert.Equal(6, frm.cmbDo.SelectedIndex)
                    Assert.Equal(Zl("6 000,00"), frm.txtBruttoRazem.Text)
+
+                   ' Grosze brutto zostają w tabeli i w sumach
+                   frm.txtBrutto.Text = "4999,50"
+                   Assert.Equal(Zl("4 999,50"), frm.txtB7.Text)
+                   Assert.Equal(Zl("4 999,50"), frm.txtBruttoRazem.Text)
                End Sub)
     End Sub
 
