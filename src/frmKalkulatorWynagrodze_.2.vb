@@ -352,12 +352,9 @@ nowepetla:
         If chbEmerytalneRentowe.Checked = True Then
 
         Else
-            ' Setting Checked from code raises no Click, so PrzełącznikOgraniczenia is called
-            ' here to hide the caps tab and bring back the simulation tab.
-            If chbOgraniczenie.Checked = True Then
-                chbOgraniczenie.Checked = False
-                PrzełącznikOgraniczenia()
-            End If
+            ' Setting Checked from code raises no Click, but chbOgraniczenie_CheckedChanged runs
+            ' PrzełącznikOgraniczenia, which hides the caps tab.
+            chbOgraniczenie.Checked = False
         End If
 
         Wylicz()
