@@ -190,7 +190,7 @@ Public Class frmFundusze
         Integer.TryParse(strRok, intRok)
 
         ' The year and day digits go into the date text below as they stand, so both must be digits.
-        If intDzień <> 0 And intMiesiąc <> 0 And intRok >= 0 And strRok & strDzień Like "####" Then
+        If intDzień <> 0 And intMiesiąc <> 0 And strRok & strDzień Like "####" Then
             ' The label keeps the PESEL day digits with their leading zero, e.g. "05 maja 1984
             ' r.". IntXXWiek supplies the century prefix.
             LblDataUrodzenia.Text = strDzień & " " & strMiesiącSłownie & " " & IntXXWiek.ToString("n0") & strRok & " " & "r."
