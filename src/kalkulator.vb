@@ -1,4 +1,0 @@
-Partial Public Class frmKalkulatorWynagrodzeń
-    Inherits System.Windows.Forms.Form
-
-End Class
