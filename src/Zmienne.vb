@@ -3,7 +3,7 @@ Module Zmienne
     ''' Module fields are shared by every form and keep the last computed value until they are
     ''' overwritten; unassigned Doubles start at 0.
     ''' </summary>
-    Public dblBrutto, dblWynagrodzenieChorobowe, dblPodstawaUbezpieceniaEmerytRent, dblDodatkowyZUS, dblUbezpieczenieEmerytalne,
+    Public dblBrutto, dblWynagrodzenieChorobowe, dblPodstawaUbezpieczeniaEmerytRent, dblDodatkowyZUS, dblUbezpieczenieEmerytalne,
         dblUbezpieczenieEmerytalnePr, dblUbezpieczenieRentowe, dblUbezpieczenieRentowePr, dblPodstawaChorobowego, dblUbezpieczenieChorobowe,
         dblOgraniczenieChorobowe, dblPodstawaWypadkowa, dblUbezpieczenieWypadkowe, dblStawkaWypadkowa As Double
 

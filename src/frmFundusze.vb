@@ -37,7 +37,7 @@ Public Class frmFundusze
     'Ograniczenie stosowania PIK:
     Dim DataOgraniczenie As Date        '=#05/27/2014#
 
-    Private Sub FrmKalkulator_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFundusze_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         txtPesel.Select()           '---> pozycjonowanie pola tekstowego na początku
 
         'Wyznaczanie bieżącej daty:
@@ -353,7 +353,7 @@ Public Class frmFundusze
     ''' <summary>
     ''' Any change of the chosen date reruns the whole fund decision for the current PESEL.
     ''' </summary>
-    Private Sub dtpWyliczenie_TextChanged(sender As Object, e As System.EventArgs) Handles dtpWyliczenie.ValueChanged
+    Private Sub dtpWyliczenie_ValueChanged(sender As Object, e As System.EventArgs) Handles dtpWyliczenie.ValueChanged
         If txtPesel.Text = "" Then
             MsgBox("Wprowadź najpierw numer Pesel!")
             Exit Sub
@@ -633,21 +633,21 @@ Public Class frmFundusze
                     ' birthday month or day is still ahead.
                     Select Case intWiekLatWyliczenie
                         Case Is < 30
-                            Zatrudnieiebezrobotnego()
+                            ZatrudnienieBezrobotnego()
                             Label2.Visible = False
                             Label3.Visible = False
                             LblFunduszPracy.Visible = False
                             lblFGŚP.Visible = False
                         Case 30
                             If intWiekMiesięcyWyliczenie < 0 Then
-                                Zatrudnieiebezrobotnego()
+                                ZatrudnienieBezrobotnego()
                                 Label2.Visible = False
                                 Label3.Visible = False
                                 LblFunduszPracy.Visible = False
                                 lblFGŚP.Visible = False
                             ElseIf intWiekMiesięcyWyliczenie = 0 Then
                                 If intWiekDniWyliczenie < 0 Then
-                                    Zatrudnieiebezrobotnego()
+                                    ZatrudnienieBezrobotnego()
                                     Label2.Visible = False
                                     Label3.Visible = False
                                     LblFunduszPracy.Visible = False
@@ -695,7 +695,7 @@ Public Class frmFundusze
 
     ''' <summary>
     ''' Decides the 55 (women) or 60 (men) exemption on the calculation date into int55 or int60. It
-    ''' sets DataWiek5560 through WpisDat or WpisDatMężczyźni. Only the flag for the current sex is
+    ''' sets DataWiek5560 through WpisDatKobiety or WpisDatMężczyźni. Only the flag for the current sex is
     ''' written.
     ''' </summary>
     Function DataUkończenia()
@@ -704,7 +704,7 @@ Public Class frmFundusze
             Select Case intWiekLatWyliczenie
                 Case Is > 55
                     int55 = 1
-                    WpisDat()
+                    WpisDatKobiety()
                 Case 55
                     If intWiekMiesięcyWyliczenie = 0 Then
                         ' strDzień holds the two PESEL digits, e.g. "01". Comparing it with 1
@@ -713,10 +713,10 @@ Public Class frmFundusze
                         ' the next month.
                         If strDzień = 1 Then
                             int55 = 1
-                            WpisDat()
+                            WpisDatKobiety()
                         Else
                             int55 = 0
-                            WpisDat()
+                            WpisDatKobiety()
                         End If
                     Else
                         ' Reached with months > 0 (the birthday month is already past this year)
@@ -724,11 +724,11 @@ Public Class frmFundusze
                         ' birthday month last year). In both cases the month of the 55th birthday
                         ' is over.
                         int55 = 1
-                        WpisDat()
+                        WpisDatKobiety()
                     End If
                 Case Else
                     int55 = 0
-                    WpisDat()
+                    WpisDatKobiety()
             End Select
         End If
 
@@ -769,7 +769,7 @@ Public Class frmFundusze
     ''' AddMonths(1) gives 15 April, and AddDays(-15 + 1) gives 1 April. The day is taken from the
     ''' shifted date, since AddMonths turns 31 January into 28 February.
     ''' </summary>
-    Function WpisDat()
+    Function WpisDatKobiety()
         If strDzień = 1 Then
             DataWiek5560 = DataUrodzenia.AddYears(55)
         Else
@@ -780,7 +780,7 @@ Public Class frmFundusze
     End Function
 
     ''' <summary>
-    ''' Same steps as WpisDat, with 60 years for men.
+    ''' Same steps as WpisDatKobiety, with 60 years for men.
     ''' </summary>
     Function WpisDatMężczyźni()
         If strDzień = 1 Then
@@ -951,7 +951,7 @@ Public Class frmFundusze
     ''' <summary>
     ''' Same period calculation as ZatrudnienieZUP, for criterion 3.
     ''' </summary>
-    Function Zatrudnieiebezrobotnego()
+    Function ZatrudnienieBezrobotnego()
 
         'powtórka dla zatrudnienia osoby bezrobotnej
         DataWyliczenieCase1 = DataWyliczenie.AddMonths(1)

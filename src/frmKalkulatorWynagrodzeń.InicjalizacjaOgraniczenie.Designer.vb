@@ -707,18 +707,18 @@ Partial Public Class frmKalkulatorWynagrodzeń
         Me.GroupBox13.TabIndex = 29
         Me.GroupBox13.TabStop = False
         '
-        'Button1
+        'btnWydruk
         '
-        Me.Button1.BackColor = System.Drawing.Color.DarkSalmon
-        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.Button1.ForeColor = System.Drawing.Color.Black
-        Me.Button1.Location = New System.Drawing.Point(616, 704)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(116, 26)
-        Me.Button1.TabIndex = 84
-        Me.Button1.Text = "Wydruk LP"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btnWydruk.BackColor = System.Drawing.Color.DarkSalmon
+        Me.btnWydruk.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnWydruk.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.btnWydruk.ForeColor = System.Drawing.Color.Black
+        Me.btnWydruk.Location = New System.Drawing.Point(616, 704)
+        Me.btnWydruk.Name = "btnWydruk"
+        Me.btnWydruk.Size = New System.Drawing.Size(116, 26)
+        Me.btnWydruk.TabIndex = 84
+        Me.btnWydruk.Text = "Wydruk LP"
+        Me.btnWydruk.UseVisualStyleBackColor = False
         '
         'Label64
         '

@@ -228,7 +228,7 @@ Partial Class frmKalkulatorWynagrodzeń
         Me.Controls.Add(Me.GroupBox21)
         Me.Controls.Add(Me.Label18)
         Me.Controls.Add(Me.Label8)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnWydruk)
         Me.Controls.Add(Me.GroupBox18)
         Me.Controls.Add(Me.tabTab)
         Me.Controls.Add(Me.btnNettoToBrutto)

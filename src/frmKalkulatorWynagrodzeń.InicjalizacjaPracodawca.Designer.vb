@@ -27,14 +27,14 @@ Partial Class frmKalkulatorWynagrodzeń
         Me.Label59.Text = "Dolicz tylko do PIT (np. zasiłek chorobowy):"
         Me.Label59.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'lblPodatekOgranicznony
+        'lblPodatekOgraniczony
         '
-        Me.lblPodatekOgranicznony.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.lblPodatekOgranicznony.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblPodatekOgranicznony.Location = New System.Drawing.Point(446, 226)
-        Me.lblPodatekOgranicznony.Name = "lblPodatekOgranicznony"
-        Me.lblPodatekOgranicznony.Size = New System.Drawing.Size(79, 13)
-        Me.lblPodatekOgranicznony.TabIndex = 77
+        Me.lblPodatekOgraniczony.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.lblPodatekOgraniczony.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.lblPodatekOgraniczony.Location = New System.Drawing.Point(446, 226)
+        Me.lblPodatekOgraniczony.Name = "lblPodatekOgraniczony"
+        Me.lblPodatekOgraniczony.Size = New System.Drawing.Size(79, 13)
+        Me.lblPodatekOgraniczony.TabIndex = 77
         '
         'lblZdrowotneOdliczOgraniczone
         '

@@ -9,12 +9,12 @@ Partial Class frmKalkulatorWynagrodzeń
     Friend WithEvents lblPodstawaWypadkowaPracodawcy As System.Windows.Forms.Label
     Friend WithEvents Label58 As System.Windows.Forms.Label
     Friend WithEvents lblPodstawaERPracodawcy As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnWydruk As System.Windows.Forms.Button
     Friend WithEvents lblKwotaZmniejszającaPodatek As System.Windows.Forms.Label
     Friend WithEvents lblPodatekHipotetyczny As System.Windows.Forms.Label
     Friend WithEvents lblHipotetyczny As System.Windows.Forms.Label
     Friend WithEvents lblZdrowotneOgraniczone As System.Windows.Forms.Label
-    Friend WithEvents lblPodatekOgranicznony As System.Windows.Forms.Label
+    Friend WithEvents lblPodatekOgraniczony As System.Windows.Forms.Label
     Friend WithEvents lblZdrowotneOdliczOgraniczone As System.Windows.Forms.Label
     Friend WithEvents lblStawkaPodatku As System.Windows.Forms.Label
     Friend WithEvents chbPPK As System.Windows.Forms.CheckBox

@@ -9,14 +9,14 @@ Partial Public Class frmKalkulatorWynagrodzeń
     ''' </summary>
     Dim kup As Double
     Dim Dochód As Double
-    Dim KwotaZmniejszjąca As Double
+    Dim KwotaZmniejszająca As Double
     Dim KwotaDoWypłaty As Double
 
     Dim KwotaOczekiwana As Double
     ''' <summary>
     ''' Unlike the numeric fields around it, this String starts as Nothing until it is assigned.
     ''' </summary>
-    Dim test As String
+    Dim strKwotaNetto As String
 
     ''' <summary>
     ''' All amounts are Double, which is binary floating point, so a value such as 0.01 is held only
@@ -46,7 +46,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
     Dim PodatekHipotetyczny As Double
     Dim ZdrowotneOdliczane As Double
     Dim Zaliczka As Double
-    Dim SpoleczenRazem As Double
+    Dim SpołeczneRazem As Double
     Dim ZUSRazem As Double
 
     Dim NarzutRazem As Double

@@ -314,7 +314,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
 
     'DODATKOWY PRZYCHOD CLICK
-    Private Sub txtDodatkowyPrzychod_CLick(sender As Object, e As EventArgs) Handles txtDodatkowyPrzychod.Click
+    Private Sub txtDodatkowyPrzychod_Click(sender As Object, e As EventArgs) Handles txtDodatkowyPrzychod.Click
         ' Clicking a field clears it so a new amount can be typed. The Leave handler puts "0,00"
         ' back if the field is left empty.
         txtDodatkowyPrzychod.Clear()
@@ -323,14 +323,14 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
 
     'WYNAGRODZNIE CHOROBOWE CLICK
-    Private Sub txtWynagrodzenieChorobowe_CLick(sender As Object, e As EventArgs) Handles txtWynagrodzenieChorobowe.Click
+    Private Sub txtWynagrodzenieChorobowe_Click(sender As Object, e As EventArgs) Handles txtWynagrodzenieChorobowe.Click
         txtWynagrodzenieChorobowe.Clear()
         txtWynagrodzenieChorobowe.Focus()
     End Sub
 
 
     'PPK CLICK
-    Private Sub txtPPK_CLick(sender As Object, e As EventArgs) Handles txtPPK.Click
+    Private Sub txtPPK_Click(sender As Object, e As EventArgs) Handles txtPPK.Click
         txtPPK.Clear()
         txtPPK.Focus()
     End Sub
@@ -343,7 +343,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
     End Sub
 
     'PPK DODATKOWY PRZYCHOD LEAVE
-    Private Sub txtPPKPrzychod_Leave(sender As Object, e As EventArgs) Handles txtDodatkowyPrzychod.Leave
+    Private Sub txtDodatkowyPrzychod_Leave(sender As Object, e As EventArgs) Handles txtDodatkowyPrzychod.Leave
         ' An empty field is set to "0,00", written with a comma as the decimal separator, so it
         ' still reads as zero.
         If txtDodatkowyPrzychod.Text = "" Then
@@ -369,7 +369,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
 
     'DODATKOWY PRZYCHOD TEXT CHANGED
-    Private Sub txtPPKPrzychod_TextChanged(sender As Object, e As EventArgs) Handles txtDodatkowyPrzychod.TextChanged
+    Private Sub txtDodatkowyPrzychod_TextChanged(sender As Object, e As EventArgs) Handles txtDodatkowyPrzychod.TextChanged
         Wylicz()
     End Sub
 

@@ -22,7 +22,6 @@ Partial Public Class frmKalkulatorWynagrodzeń
         End If
 
         'Ograniczenie wynagrodzenia zasadniczego
-        Dim pwn As Object
         ' Above 500000 the field is cleared and everything in the Else is skipped, so all result
         ' labels keep their previous values. The later limits work differently: each one only
         ' zeroes its own amount, and the calculation continues.
@@ -160,10 +159,10 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 If chbOgraniczenie.Checked = False Then
                     If Math.Round(dblBrutto + dblDodatkowyZUS, 2, MidpointRounding.AwayFromZero) <= OgraniczenieRok Then
                         KasujOpisy()
-                        dblPodstawaUbezpieceniaEmerytRent = Math.Round(dblBrutto + dblDodatkowyZUS, 2, MidpointRounding.AwayFromZero)
+                        dblPodstawaUbezpieczeniaEmerytRent = Math.Round(dblBrutto + dblDodatkowyZUS, 2, MidpointRounding.AwayFromZero)
                     Else
                         WpiszOpisy()
-                        dblPodstawaUbezpieceniaEmerytRent = Math.Round(OgraniczenieRok, 2, MidpointRounding.AwayFromZero)
+                        dblPodstawaUbezpieczeniaEmerytRent = Math.Round(OgraniczenieRok, 2, MidpointRounding.AwayFromZero)
                     End If
                 End If
 
@@ -282,7 +281,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                             WpiszOpisy()
                             ' Once the earlier months alone pass the cap, the pension and
                             ' disability base for this month is 0.
-                            dblPodstawaUbezpieceniaEmerytRent = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblPodstawaUbezpieczeniaEmerytRent = Math.Round(0, 2, MidpointRounding.AwayFromZero)
                         Else
                             Double.TryParse(SumaRoku + dblBrutto + dblDodatkowyZUS - OgraniczenieRok, Przekroczenie)
                             Przekroczenie = Math.Round(Przekroczenie, 2, MidpointRounding.AwayFromZero)
@@ -292,7 +291,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 lblPrzekroczenieRóżnica.Text = Format(Przekroczenie, "n2").ToString
                                 lblLimit.Text = ""
                                 KasujOpisy()
-                                dblPodstawaUbezpieceniaEmerytRent = Math.Round(dblBrutto + dblDodatkowyZUS, 2, MidpointRounding.AwayFromZero)
+                                dblPodstawaUbezpieczeniaEmerytRent = Math.Round(dblBrutto + dblDodatkowyZUS, 2, MidpointRounding.AwayFromZero)
                             Else
 
                                 WpiszOpisy()
@@ -302,8 +301,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ' the earlier months. Example: a cap of 157770, earlier months of
                                 ' 150000 and 10000 this month give an excess of 2230 and a base of
                                 ' 7770.
-                                dblPodstawaUbezpieceniaEmerytRent = Math.Round(OgraniczenieRok - SumaRoku, 2, MidpointRounding.AwayFromZero)
-                                lblLimit.Text = Format(dblPodstawaUbezpieceniaEmerytRent, "n2").ToString
+                                dblPodstawaUbezpieczeniaEmerytRent = Math.Round(OgraniczenieRok - SumaRoku, 2, MidpointRounding.AwayFromZero)
+                                lblLimit.Text = Format(dblPodstawaUbezpieczeniaEmerytRent, "n2").ToString
                             End If
                         End If
 
@@ -336,7 +335,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                             lblPrzekroczenieRóżnica.Text = Format(Math.Round(SumaUWieluPracodawców + dblBrutto + dblDodatkowyZUS - OgraniczenieRok, 2, MidpointRounding.AwayFromZero), "n2").ToString
                             lblLimit.Text = ""
                             WpiszOpisy()
-                            dblPodstawaUbezpieceniaEmerytRent = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblPodstawaUbezpieczeniaEmerytRent = Math.Round(0, 2, MidpointRounding.AwayFromZero)
                         Else
                             Double.TryParse(SumaUWieluPracodawców + PrzychódUDrugiego + dblBrutto + dblDodatkowyZUS - OgraniczenieRok, Przekroczenie)
                             Przekroczenie = Math.Round(Przekroczenie, 2, MidpointRounding.AwayFromZero)
@@ -345,7 +344,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 lblPrzekroczenieRóżnica.Text = Math.Round(0, 2, MidpointRounding.AwayFromZero)
                                 lblLimit.Text = ""
                                 KasujOpisy()
-                                dblPodstawaUbezpieceniaEmerytRent = Math.Round(dblBrutto + dblDodatkowyZUS, 2, MidpointRounding.AwayFromZero)
+                                dblPodstawaUbezpieczeniaEmerytRent = Math.Round(dblBrutto + dblDodatkowyZUS, 2, MidpointRounding.AwayFromZero)
                             Else
 
                                 lblPrzekroczenieRóżnica.Text = Format(Przekroczenie, "n2").ToString
@@ -365,7 +364,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 lblOgraniczenieMiesięczneTekst.Text = "Ograniczenie podstawy ubezpieczeń emerytalno-rentowych w b. m. do kwoty:"
                                 lblLimit.Text = Format(Limit, "n2").ToString
                                 WpiszOpisy()
-                                dblPodstawaUbezpieceniaEmerytRent = Math.Round(Limit, 2, MidpointRounding.AwayFromZero)
+                                dblPodstawaUbezpieczeniaEmerytRent = Math.Round(Limit, 2, MidpointRounding.AwayFromZero)
 
                             End If
                         End If
@@ -401,32 +400,32 @@ Partial Public Class frmKalkulatorWynagrodzeń
             Else
                 ' Without pension and disability insurance, all three social bases are 0,
                 ' including sickness and accident, whatever their own boxes say.
-                dblPodstawaUbezpieceniaEmerytRent = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                dblPodstawaUbezpieczeniaEmerytRent = Math.Round(0, 2, MidpointRounding.AwayFromZero)
                 dblPodstawaChorobowego = Math.Round(0, 2, MidpointRounding.AwayFromZero)
                 dblPodstawaWypadkowa = Math.Round(0, 2, MidpointRounding.AwayFromZero)
             End If
 
             ' The same, possibly capped, base drives both the employee and the employer pension
             ' and disability contributions.
-            lblPodstawER.Text = Format(dblPodstawaUbezpieceniaEmerytRent, "n2").ToString
-            lblPodstawaERPracodawcy.Text = Format(dblPodstawaUbezpieceniaEmerytRent, "n2").ToString
+            lblPodstawER.Text = Format(dblPodstawaUbezpieczeniaEmerytRent, "n2").ToString
+            lblPodstawaERPracodawcy.Text = Format(dblPodstawaUbezpieczeniaEmerytRent, "n2").ToString
             lblPodstawChorobowych.Text = Format(dblPodstawaChorobowego, "n2").ToString
             lblPodstawaWypadkowaPracodawcy.Text = Format(dblPodstawaWypadkowa, "n2").ToString
 
 
             'Ubezpieczenie emerytalne
-            dblUbezpieczenieEmerytalne = Math.Round(0.0976 * dblPodstawaUbezpieceniaEmerytRent, 2, MidpointRounding.AwayFromZero)
+            dblUbezpieczenieEmerytalne = Math.Round(0.0976 * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
             lblEmerytalne.Text = Format(dblUbezpieczenieEmerytalne, "n2").ToString
             ' The employer pays the same 9.76% as the employee. On 6000 that is 585.60 each.
-            dblUbezpieczenieEmerytalnePr = Math.Round(0.0976 * dblPodstawaUbezpieceniaEmerytRent, 2, MidpointRounding.AwayFromZero)
+            dblUbezpieczenieEmerytalnePr = Math.Round(0.0976 * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
             lblEmerytalnePracod.Text = Format(dblUbezpieczenieEmerytalnePr, "n2").ToString
 
             'Ubezpieczenie rentowe
-            dblUbezpieczenieRentowe = Math.Round(0.015 * dblPodstawaUbezpieceniaEmerytRent, 2, MidpointRounding.AwayFromZero)
+            dblUbezpieczenieRentowe = Math.Round(0.015 * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
             lblRentowe.Text = Format(dblUbezpieczenieRentowe, "n2").ToString
             ' The employer's disability rate is 6.5% and the employee's is 1.5%. On 6000 that is
             ' 390.00 against 90.00.
-            dblUbezpieczenieRentowePr = Math.Round(0.065 * dblPodstawaUbezpieceniaEmerytRent, 2, MidpointRounding.AwayFromZero)
+            dblUbezpieczenieRentowePr = Math.Round(0.065 * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
             lblRentowePracod.Text = Format(dblUbezpieczenieRentowePr, "n2").ToString
 
             'Ubezpieczenie chorobowe
@@ -448,21 +447,21 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
             ' The nominal employee rate is 9.76 pension plus 1.5 disability, giving 11.26.
             ' Sickness adds 2.45, giving 13.71.
-            Dim dbl As Double = 0
+            Dim dblProcent As Double = 0
             If chbEmerytalneRentowe.Checked = True Then
-                dbl = 11.26
+                dblProcent = 11.26
             End If
             If chbChorobowe.Checked = True Then
-                dbl = dbl + 2.45
+                dblProcent = dblProcent + 2.45
             End If
             ' The label texts written earlier in this pass act as flags here. When either holds
             ' text, the shown rate becomes the real contributions divided by the uncapped base, so
             ' this depends on those labels being set before this point. Without a base the
             ' nominal rate stays.
             If (lblOgraniczenieChorobowa.Text <> "" Or lblOgraniczoneEmerytRent.Text <> "") And dblBrutto + dblDodatkowyZUS <> 0 Then
-                dbl = (dblUbezpieczenieEmerytalne + dblUbezpieczenieRentowe + dblUbezpieczenieChorobowe) / (dblBrutto + dblDodatkowyZUS) * 100
+                dblProcent = (dblUbezpieczenieEmerytalne + dblUbezpieczenieRentowe + dblUbezpieczenieChorobowe) / (dblBrutto + dblDodatkowyZUS) * 100
             End If
-            lblProcent.Text = Math.Round(dbl, 2, MidpointRounding.AwayFromZero) & "%  podstawy"
+            lblProcent.Text = Math.Round(dblProcent, 2, MidpointRounding.AwayFromZero) & "%  podstawy"
 
             'Ubezpieczenie zdrowotne
 
@@ -515,7 +514,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
             If chbFEP.Checked = True Then
                 ' The FEP base reuses the pension and disability base after capping, so FEP stops
                 ' under the same annual cap. 1.5% of 6000 is 90.00.
-                dblPodstawaFEP = Math.Round(dblPodstawaUbezpieceniaEmerytRent, 2, MidpointRounding.AwayFromZero)
+                dblPodstawaFEP = Math.Round(dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
             Else
                 dblPodstawaFEP = Math.Round(0, 2, MidpointRounding.AwayFromZero)
             End If
@@ -744,9 +743,9 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
             'Dla beneficjantów umowa na rzecz pracy - podatek ograniczony w przypadku przekroczenia progu podatkowego
             If rdbDo26.Checked = True Then
-                lblPodatekOgranicznony.Text = "! Ograniczona!"
+                lblPodatekOgraniczony.Text = "! Ograniczona!"
             Else
-                lblPodatekOgranicznony.Text = ""
+                lblPodatekOgraniczony.Text = ""
             End If
 
             lblZaliczka.Text = Format(dblPDOFDoZaplaty, "n0").ToString
@@ -785,7 +784,6 @@ Partial Public Class frmKalkulatorWynagrodzeń
             Symulacja()
 
         End If
-        Return pwn
     End Function
 
 

@@ -38,16 +38,16 @@ Partial Public Class frmKalkulatorWynagrodzeń
         txtBrutto.Clear()
         lblZdrowotneOdliczane.Text = Nothing
         lblZdrowotneOdliczOgraniczone.Text = Nothing
-        lblPodatekOgranicznony.Text = Nothing
+        lblPodatekOgraniczony.Text = Nothing
         Wylicz()
     End Sub
-    Private Sub txtWynagrodzenieCgorobowe_Click(sender As Object, e As EventArgs) Handles txtWynagrodzenieChorobowe.Click
+    Private Sub txtWynagrodzenieChorobowe_Click_Wylicz(sender As Object, e As EventArgs) Handles txtWynagrodzenieChorobowe.Click
         txtWynagrodzenieChorobowe.Clear()
         ' The result labels are cleared only when no gross is set.
         If dblBrutto = 0 Then
             lblZdrowotneOdliczane.Text = Nothing
             lblZdrowotneOdliczOgraniczone.Text = Nothing
-            lblPodatekOgranicznony.Text = Nothing
+            lblPodatekOgraniczony.Text = Nothing
         End If
 
         Wylicz()
@@ -199,21 +199,21 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
         Dim i As Integer = 0
         Dim intPonowienie As Integer = 0
-        test = InputBox("Podaj kwotę wynagrodzenia netto:", "Wynagrodzenie netto")
+        strKwotaNetto = InputBox("Podaj kwotę wynagrodzenia netto:", "Wynagrodzenie netto")
 
-        If test = "" Then
+        If strKwotaNetto = "" Then
             dblBrutto = Decimal.Zero
             Wylicz()
 
         Else
-            If IsNumeric(test) = False Then
+            If IsNumeric(strKwotaNetto) = False Then
                 MsgBox("Podana wartość jest nieprawidłowa. Należy podać wartość liczbową!")
                 dblBrutto = Decimal.Zero
                 Wylicz()
 
             Else
 
-                Double.TryParse(test, dblNetto)
+                Double.TryParse(strKwotaNetto, dblNetto)
                 dblNetto = Math.Round(dblNetto, 2, MidpointRounding.AwayFromZero)
 
                 If dblNetto < 0 Then
@@ -511,15 +511,15 @@ nowepetla:
 
         Wylicz()
     End Sub
-    Private Sub tabPracownik_Enter(sender As Object, e As EventArgs) Handles tabTab.SelectedIndexChanged
+    Private Sub tabTab_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tabTab.SelectedIndexChanged
         If tabTab.SelectedTab Is tabPracownik Then txtBrutto.Select()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnSprawdzFundusze.Click
+    Private Sub btnSprawdzFundusze_Click(sender As Object, e As EventArgs) Handles btnSprawdzFundusze.Click
         frmFundusze.Show()
     End Sub
 
-    Private Sub Wydruk_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btnWydruk_Click(sender As Object, e As EventArgs) Handles btnWydruk.Click
         frmWydruk.Show()
     End Sub
 
@@ -549,8 +549,8 @@ nowepetla:
 
         Dim sep As String
         sep = System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
-        Dim thet As TextBox
-        thet = CType(sender, TextBox)
+        Dim txtPole As TextBox
+        txtPole = CType(sender, TextBox)
 
         ' Backspace is always let through and skips every later check. Any other key that is not a
         ' digit or separator, Ctrl shortcuts included, is refused at the end.
@@ -568,27 +568,27 @@ nowepetla:
                 e.Handled = True
 
             End If
-            If e.KeyChar = ",".ToString And thet.SelectionStart = 0 Then
+            If e.KeyChar = ",".ToString And txtPole.SelectionStart = 0 Then
                 e.Handled = True
             End If
-            If e.KeyChar = "0".ToString And thet.SelectionStart = 1 Then
-                If Microsoft.VisualBasic.Left(thet.Text, 1) = "0" Then
+            If e.KeyChar = "0".ToString And txtPole.SelectionStart = 1 Then
+                If Microsoft.VisualBasic.Left(txtPole.Text, 1) = "0" Then
                     e.Handled = True
                 End If
 
             End If
             ' A leading 0 may only be followed by the separator. With text "0" and the caret after
             ' it, "5" and "0" are refused and "," gives "0,".
-            If e.KeyChar <> ",".ToString And thet.SelectionStart = 1 Then
-                If Microsoft.VisualBasic.Left(thet.Text, 1) = "0" Then
+            If e.KeyChar <> ",".ToString And txtPole.SelectionStart = 1 Then
+                If Microsoft.VisualBasic.Left(txtPole.Text, 1) = "0" Then
                     e.Handled = True
                 End If
 
             End If
             ' Once two digits follow the separator, a key typed after the separator is refused
             ' unless it replaces a selection. "12,34" can still become "112,34".
-            If thet.Text.IndexOf(",") <> -1 Then
-                If thet.Text.Length >= thet.Text.IndexOf(",") + 3 And thet.SelectionStart > thet.Text.IndexOf(",") And thet.SelectionLength = 0 Then
+            If txtPole.Text.IndexOf(",") <> -1 Then
+                If txtPole.Text.Length >= txtPole.Text.IndexOf(",") + 3 And txtPole.SelectionStart > txtPole.Text.IndexOf(",") And txtPole.SelectionLength = 0 Then
                     e.Handled = True
                 End If
             End If
@@ -605,21 +605,21 @@ nowepetla:
             If e.KeyChar = ".".ToString And ((TryCast(sender, TextBox)).Text.Contains(".")) Then
                 e.Handled = True
             End If
-            If e.KeyChar = ".".ToString And thet.SelectionStart = 0 Then
+            If e.KeyChar = ".".ToString And txtPole.SelectionStart = 0 Then
                 e.Handled = True
             End If
-            If e.KeyChar = "0".ToString And thet.SelectionStart = 1 Then
-                If Microsoft.VisualBasic.Left(thet.Text, 1) = "0" Then
+            If e.KeyChar = "0".ToString And txtPole.SelectionStart = 1 Then
+                If Microsoft.VisualBasic.Left(txtPole.Text, 1) = "0" Then
                     e.Handled = True
                 End If
             End If
-            If e.KeyChar <> ".".ToString And thet.SelectionStart = 1 Then
-                If Microsoft.VisualBasic.Left(thet.Text, 1) = "0" Then
+            If e.KeyChar <> ".".ToString And txtPole.SelectionStart = 1 Then
+                If Microsoft.VisualBasic.Left(txtPole.Text, 1) = "0" Then
                     e.Handled = True
                 End If
             End If
-            If thet.Text.IndexOf(".") <> -1 Then
-                If thet.Text.Length >= thet.Text.IndexOf(".") + 3 And thet.SelectionStart > thet.Text.IndexOf(".") And thet.SelectionLength = 0 Then
+            If txtPole.Text.IndexOf(".") <> -1 Then
+                If txtPole.Text.Length >= txtPole.Text.IndexOf(".") + 3 And txtPole.SelectionStart > txtPole.Text.IndexOf(".") And txtPole.SelectionLength = 0 Then
                     e.Handled = True
                 End If
             End If

@@ -47,11 +47,11 @@ Public Class frmMiesiac
         'określonych dla miesięcy pełnych
         Dim intMiesiac As Integer
         'posłużą do wydobycia wartości liczby godzin przy każdym miesiącu
-        Dim intLiczbaGodzin() As Integer
+        Dim intLiczbaGodzin2020() As Integer
         'lub
 
         'Dla frmMiesiąc-------------------------------
-        Dim intLiczbaGodzin2() As Integer
+        Dim intLiczbaGodzin2021() As Integer
         '----------------------------------------------
         'posłużą do wydobycia wartości liczby godzin przy każdym miesiącu
 
@@ -86,16 +86,16 @@ Public Class frmMiesiac
         'danego miesiąca - zgodnie z w kotra dana liczba występuje rok rocznie, czyli kolejność jest miesięczna roczna stała; jeżeli miesiąc jest styczeń, to jego liczba porządkowa wynosi 1, luty - 2, itd.
 
         'Przydzielenie dla zmiennej intLiczbGodzin wartości tablicy liczb godzin dla kolejnych liczb tablicy od 0 do 11 (12 liczb)
-        intLiczbaGodzin = {168, 160, 176, 168, 160, 168, 184, 160, 176, 176, 160, 168}
+        intLiczbaGodzin2020 = {168, 160, 176, 168, 160, 168, 184, 160, 176, 176, 160, 168}
         ' The Select below uses the first table for 2020 and this one for 2021. Each holds twelve
         ' monthly hour counts, indexed by month number minus 1.
-        intLiczbaGodzin2 = {152, 160, 184, 168, 152, 168, 176, 176, 176, 168, 160, 176}
+        intLiczbaGodzin2021 = {152, 160, 184, 168, 152, 168, 176, 176, 176, 168, 160, 176}
         Select Case intRok
             'Dla roku 2020
             Case 2020
-                txtLiczbaGodzinDoPrzepracowania.Text = intLiczbaGodzin(intMiesiac - 1)
+                txtLiczbaGodzinDoPrzepracowania.Text = intLiczbaGodzin2020(intMiesiac - 1)
             Case 2021
-                txtLiczbaGodzinDoPrzepracowania.Text = intLiczbaGodzin2(intMiesiac - 1)
+                txtLiczbaGodzinDoPrzepracowania.Text = intLiczbaGodzin2021(intMiesiac - 1)
         End Select
         'Pozycja miesiąca na ComboBox'ie przeliczona na przyporządkowaniu indeksowanemu jest
         'p0mniejszona o liczbę 1 ponieważ Combobox'y zaczynają numerować od 0 a nie od 1, czyli styczeń ma numer 0, a nie 1.

@@ -55,7 +55,7 @@ Public Class frmNadwyzkaPrzychodu
 
     Private Sub txtPrzychodZwolniony_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrzychodZwolniony.KeyPress
         Dim strSeparator As String = System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
-        Dim strTekst As TextBox = sender
+        Dim txtTekst As TextBox = sender
 
         ' Backspace is let through before any other rule can block it.
         If AscW(e.KeyChar) = 8 Then
@@ -74,27 +74,27 @@ Public Class frmNadwyzkaPrzychodu
                 e.Handled = True
             End If
 
-            If e.KeyChar = "," And strTekst.SelectionStart = 0 Then
+            If e.KeyChar = "," And txtTekst.SelectionStart = 0 Then
                 e.Handled = True
             End If
 
-            If e.KeyChar = "0" And strTekst.SelectionStart = 1 Then  'blokada 00 na pocz.
-                If Microsoft.VisualBasic.Left(strTekst.Text, 1) = "0" Then
+            If e.KeyChar = "0" And txtTekst.SelectionStart = 1 Then  'blokada 00 na pocz.
+                If Microsoft.VisualBasic.Left(txtTekst.Text, 1) = "0" Then
                     e.Handled = True
                 End If
             End If
 
             ' After a leading zero, only the separator is accepted.
-            If e.KeyChar <> "," And strTekst.SelectionStart = 1 Then  'blokada wpisania liczby i ,  na pocz.
-                If Microsoft.VisualBasic.Left(strTekst.Text, 1) = "0" Then
+            If e.KeyChar <> "," And txtTekst.SelectionStart = 1 Then  'blokada wpisania liczby i ,  na pocz.
+                If Microsoft.VisualBasic.Left(txtTekst.Text, 1) = "0" Then
                     e.Handled = True
                 End If
             End If
 
             ' Two decimals at most. For "12,34" the separator index is 2 and the length is 5, so
             ' further keys after the separator are blocked unless they replace a selection.
-            If Not strTekst.Text.IndexOf(",") = -1 Then
-                If Not strTekst.Text.Length < strTekst.Text.IndexOf(",") + 3 And strTekst.SelectionStart > strTekst.Text.IndexOf(",") And strTekst.SelectionLength = 0 Then
+            If Not txtTekst.Text.IndexOf(",") = -1 Then
+                If Not txtTekst.Text.Length < txtTekst.Text.IndexOf(",") + 3 And txtTekst.SelectionStart > txtTekst.Text.IndexOf(",") And txtTekst.SelectionLength = 0 Then
                     e.Handled = True
                 End If
             End If
@@ -113,24 +113,24 @@ Public Class frmNadwyzkaPrzychodu
                 e.Handled = True
             End If
 
-            If e.KeyChar = "." And strTekst.SelectionStart = 0 Then
+            If e.KeyChar = "." And txtTekst.SelectionStart = 0 Then
                 e.Handled = True
             End If
 
-            If e.KeyChar = "0" And strTekst.SelectionStart = 1 Then  'blokada 00 na pocz.
-                If Microsoft.VisualBasic.Left(strTekst.Text, 1) = "0" Then
+            If e.KeyChar = "0" And txtTekst.SelectionStart = 1 Then  'blokada 00 na pocz.
+                If Microsoft.VisualBasic.Left(txtTekst.Text, 1) = "0" Then
                     e.Handled = True
                 End If
             End If
 
-            If e.KeyChar <> "." And strTekst.SelectionStart = 1 Then  'blokada wpisania liczby i ,  na pocz.
-                If Microsoft.VisualBasic.Left(strTekst.Text, 1) = "0" Then
+            If e.KeyChar <> "." And txtTekst.SelectionStart = 1 Then  'blokada wpisania liczby i ,  na pocz.
+                If Microsoft.VisualBasic.Left(txtTekst.Text, 1) = "0" Then
                     e.Handled = True
                 End If
             End If
 
-            If Not strTekst.Text.IndexOf(".") = -1 Then
-                If Not strTekst.Text.Length < strTekst.Text.IndexOf(".") + 3 And strTekst.SelectionStart > strTekst.Text.IndexOf(".") And strTekst.SelectionLength = 0 Then
+            If Not txtTekst.Text.IndexOf(".") = -1 Then
+                If Not txtTekst.Text.Length < txtTekst.Text.IndexOf(".") + 3 And txtTekst.SelectionStart > txtTekst.Text.IndexOf(".") And txtTekst.SelectionLength = 0 Then
                     e.Handled = True
                 End If
             End If

@@ -80,7 +80,7 @@ Public Class DialogiTesty
     Sub Wydruk_LP_pokazuje_liste_plac_biezacego_wyliczenia()
         WOknie(Sub(frm)
                    Wpisz(frm.txtBrutto, "6000")
-                   frm.Button1.PerformClick()
+                   frm.btnWydruk.PerformClick()
                    Dim frmWydruk = Formularze.frmWydruk
                    Assert.True(frmWydruk.Visible)
                    Assert.Equal(Zl("4 318,43"), frmWydruk.lblNetto.Text)
@@ -91,7 +91,7 @@ Public Class DialogiTesty
                    frmWydruk.btnZamknij.PerformClick()
                    frm.txtBrutto.Clear()
                    Wpisz(frm.txtBrutto, "5000")
-                   frm.Button1.PerformClick()
+                   frm.btnWydruk.PerformClick()
                    Assert.Equal(Zl("5 000,00"), Formularze.frmWydruk.lblBrutto.Text)
                End Sub)
     End Sub
