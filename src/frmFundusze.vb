@@ -284,7 +284,7 @@ Public Class frmFundusze
         msg = "Wprowadzony numer Pesel " & strPesel & " jest niepoprawny!"
         strPesel = txtPesel.Text
 
-        Select Case strPesel.ToString.Length
+        Select Case strPesel.Length
             Case 11
                 Pesel()
 
@@ -322,7 +322,7 @@ Public Class frmFundusze
             msg = "Wprowadzony numer Pesel " & strPesel & " jest niepoprawny!"
             strPesel = txtPesel.Text
 
-            Select Case strPesel.ToString.Length
+            Select Case strPesel.Length
                 Case 11
                     Pesel()
 

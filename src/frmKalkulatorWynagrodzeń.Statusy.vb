@@ -72,7 +72,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                     txtWynagrodzenieChorobowe.Clear()
                     ' Clearing the textbox does not change the stored amount, so it is zeroed to
                     ' match the now-empty field.
-                    dblWynagrodzenieChorobowe = Math.Round(0.0, 0, MidpointRounding.AwayFromZero)
+                    dblWynagrodzenieChorobowe = 0
                     ' Both other board and contract options are disabled so this status cannot be
                     ' combined with them.
                     chbCzlonekZarzaduRyczalt.Enabled = False
@@ -123,7 +123,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                     chbRozliczenieRyczaltowe.Enabled = False
                     txtWynagrodzenieChorobowe.Enabled = False
                     txtWynagrodzenieChorobowe.Clear()
-                    dblWynagrodzenieChorobowe = Math.Round(0.0, 0, MidpointRounding.AwayFromZero)
+                    dblWynagrodzenieChorobowe = 0
                     ' The no-commuting option is selected and kept enabled, since the other
                     ' commuting options are left as they were.
                     rdbBrak.Checked = True
@@ -140,7 +140,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                     rdbPraca.Text = "kontrakt"
                     txtWynagrodzenieChorobowe.Enabled = False
                     txtWynagrodzenieChorobowe.Clear()
-                    dblWynagrodzenieChorobowe = Math.Round(0.0, 0, MidpointRounding.AwayFromZero)
+                    dblWynagrodzenieChorobowe = 0
                     chbEmerytalneRentowe.Enabled = True '  nie ma to sensu bo i tak je doliczy
                     ' Health contribution is not re-enabled here and keeps its previous state.
                     chbChorobowe.Enabled = True

@@ -540,12 +540,12 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
         Select Case intRok
             Case 2020
-                dblBrutto = Math.Round(2600, 2, MidpointRounding.AwayFromZero)
+                dblBrutto = 2600
             Case 2021
-                dblBrutto = Math.Round(2800, 2, MidpointRounding.AwayFromZero)
+                dblBrutto = 2800
         End Select
 
-        txtBrutto.Text = Format(dblBrutto, "n2").ToString
+        txtBrutto.Text = Format(dblBrutto, "n2")
     End Sub
 
 
@@ -725,7 +725,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 ' columns. For example, 4,999.50 plus 0 shows as 4,999.50.
                 dblSkładnikB = Math.Round(dblBrutto + dblWynagrodzenieChorobowe, 2, MidpointRounding.AwayFromZero)
 
-                myControlsB(0).Text = Format(dblSkładnikB, "n2").ToString
+                myControlsB(0).Text = Format(dblSkładnikB, "n2")
             End If
         Next
 
@@ -737,7 +737,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
         For x = intOdCmb To intDoCmb
             Dim myControlsS As Control() = Me.Controls.Find("txtS" & x, True)
             If myControlsS.Length > 0 Then
-                myControlsS(0).Text = Format(dblZUSSuma, "n2").ToString
+                myControlsS(0).Text = Format(dblZUSSuma, "n2")
 
             End If
         Next
@@ -745,21 +745,21 @@ Partial Public Class frmKalkulatorWynagrodzeń
         For x = intOdCmb To intDoCmb
             Dim myControlsZ As Control() = Me.Controls.Find("txtZ" & x, True)
             If myControlsZ.Length > 0 Then
-                myControlsZ(0).Text = Format(dblUbezpieczenieZdrowotne, "n2").ToString
+                myControlsZ(0).Text = Format(dblUbezpieczenieZdrowotne, "n2")
             End If
         Next
 
         For x = intOdCmb To intDoCmb
             Dim myControlsPIT As Control() = Me.Controls.Find("txtPIT" & x, True)
             If myControlsPIT.Length > 0 Then
-                myControlsPIT(0).Text = Format(dblPDOFDoZaplaty, "n2").ToString
+                myControlsPIT(0).Text = Format(dblPDOFDoZaplaty, "n2")
             End If
         Next
 
         For x = intOdCmb To intDoCmb
             Dim myControlsN As Control() = Me.Controls.Find("txtN" & x, True)
             If myControlsN.Length > 0 Then
-                myControlsN(0).Text = Format(dblNetto, "n2").ToString
+                myControlsN(0).Text = Format(dblNetto, "n2")
 
             End If
         Next
@@ -772,7 +772,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
         For x = intOdCmb To intDoCmb
             Dim myControlsNarzut As Control() = Me.Controls.Find("txtNarzut" & x, True)
             If myControlsNarzut.Length > 0 Then
-                myControlsNarzut(0).Text = Format(dblNarzut, "n2").ToString
+                myControlsNarzut(0).Text = Format(dblNarzut, "n2")
             End If
         Next
 
@@ -883,12 +883,12 @@ Partial Public Class frmKalkulatorWynagrodzeń
         Next x
 
         'PRZYPISYWANIE WARTOŚCI DO TEXTBOXOW W TABELI
-        txtBruttoRazem.Text = Format(dblSumaB, "n2").ToString
-        txtSRazem.Text = Format(dblSumaSkladkiZUS, "n2").ToString
-        txtZRazem.Text = Format(dblSumaZUSZd, "n2").ToString
-        txtPITRazem.Text = Format(dblSumaPIT, "n2").ToString
-        txtNettoRazem.Text = Format(dblSumaNetto, "n2").ToString
-        txtNarzutRazem.Text = Format(dblSumaNarzut, "n2").ToString
+        txtBruttoRazem.Text = Format(dblSumaB, "n2")
+        txtSRazem.Text = Format(dblSumaSkladkiZUS, "n2")
+        txtZRazem.Text = Format(dblSumaZUSZd, "n2")
+        txtPITRazem.Text = Format(dblSumaPIT, "n2")
+        txtNettoRazem.Text = Format(dblSumaNetto, "n2")
+        txtNarzutRazem.Text = Format(dblSumaNarzut, "n2")
 
 
         'ŁĄCZNE KOSZTY PRACODAWCY
@@ -899,7 +899,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
         ' 3,000.00 gives 18,000.00.
         dblKosztyPracodawcy = Math.Round(dblSumaB + dblSumaNarzut, 2, MidpointRounding.AwayFromZero)
 
-        txtRazemKosztyPracodawcy.Text = Format(dblKosztyPracodawcy, "n2").ToString
+        txtRazemKosztyPracodawcy.Text = Format(dblKosztyPracodawcy, "n2")
 
     End Function
 

@@ -15,7 +15,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
         If txtBrutto.Text = "" Or IsNumeric(txtBrutto.Text) = False Then
             ' Empty or non-numeric text counts as 0. Every amount is rounded to grosze with
             ' midpoints away from zero.
-            dblBrutto = Math.Round(0.0, 2, MidpointRounding.AwayFromZero)
+            dblBrutto = 0
         Else
             Double.TryParse(txtBrutto.Text, dblBrutto)
             dblBrutto = Math.Round(dblBrutto, 2, MidpointRounding.AwayFromZero)
@@ -29,7 +29,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
             MsgBox("Uwaga! Kwota wynagrodzenia zasadniczego jest w programie ograniczona do 500.000,00 zł.")
             txtBrutto.Clear()
             txtBrutto.Select()
-            dblBrutto = Math.Round(0, 0, MidpointRounding.AwayFromZero)
+            dblBrutto = 0
         Else
 
             'Na jakiej podstawie umowy
@@ -55,7 +55,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
             'Właściwe wynagrodzenie chorobowe
             If txtWynagrodzenieChorobowe.Text = "" Or IsNumeric(txtWynagrodzenieChorobowe.Text) = False Then
-                dblWynagrodzenieChorobowe = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                dblWynagrodzenieChorobowe = 0
             Else
                 Double.TryParse(txtWynagrodzenieChorobowe.Text, dblWynagrodzenieChorobowe)
                 dblWynagrodzenieChorobowe = Math.Round(dblWynagrodzenieChorobowe, 2, MidpointRounding.AwayFromZero)
@@ -66,12 +66,12 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 MsgBox("Uwaga! Wartość wynagrodzenia chorobowego jest ograniczona w programie do 300.000,00 zł.")
                 txtWynagrodzenieChorobowe.Clear()
                 txtWynagrodzenieChorobowe.Select()
-                dblWynagrodzenieChorobowe = Math.Round(0, 0, MidpointRounding.AwayFromZero)
+                dblWynagrodzenieChorobowe = 0
             End If
 
             'Dodatkowe podstawy wymiaru składek społecznych i zdrowotnych
             If txtDodatkowyZUS.Text = "" Or IsNumeric(txtDodatkowyZUS.Text) = False Then
-                dblDodatkowyZUS = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                dblDodatkowyZUS = 0
             Else
                 Double.TryParse(txtDodatkowyZUS.Text, dblDodatkowyZUS)
                 dblDodatkowyZUS = Math.Round(dblDodatkowyZUS, 2, MidpointRounding.AwayFromZero)
@@ -82,12 +82,12 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 MsgBox("Uwaga! Dodatkowa kwota, która zwiększa podstawę oskładkowania ubezpieczeniem społecznym i zdrowotnym jest ograniczona w programie do 50.000,00 zł.")
                 txtDodatkowyZUS.Clear()
                 txtDodatkowyZUS.Select()
-                dblDodatkowyZUS = Math.Round(0, 0, MidpointRounding.AwayFromZero)
+                dblDodatkowyZUS = 0
             End If
 
             'Dodatkowy przychód podlegający opodatkowaniu
             If txtDodatkowyPrzychod.Text = "" Or IsNumeric(txtDodatkowyPrzychod.Text) = False Then
-                dblDodatkowyPrzychod = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                dblDodatkowyPrzychod = 0
             Else
                 Double.TryParse(txtDodatkowyPrzychod.Text, dblDodatkowyPrzychod)
                 dblDodatkowyPrzychod = Math.Round(dblDodatkowyPrzychod, 2, MidpointRounding.AwayFromZero)
@@ -98,12 +98,12 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 MsgBox("Uwaga! Kwota dodatkowego przychodu podlegającemu opodatkowaniu podatkiem dochodowym od soób fizycznych jest ograniczona w programie do 50.000,00 zł.")
                 txtDodatkowyPrzychod.Clear()
                 txtDodatkowyPrzychod.Select()
-                dblDodatkowyPrzychod = Math.Round(0, 0, MidpointRounding.AwayFromZero)
+                dblDodatkowyPrzychod = 0
             End If
 
             'Dodatkowy przychód PPK podlegający opodatkowaniu
             If txtPPK.Text = "" Or IsNumeric(txtPPK.Text) = False Then
-                dblDodatkowyPrzychodPPK = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                dblDodatkowyPrzychodPPK = 0
             Else
                 Double.TryParse(txtPPK.Text, dblDodatkowyPrzychodPPK)
                 dblDodatkowyPrzychodPPK = Math.Round(dblDodatkowyPrzychodPPK, 2, MidpointRounding.AwayFromZero)
@@ -114,7 +114,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 MsgBox("Uwaga! Kwota dodatkowego przychodu z tytułu PPK podlegającemu opodatkowaniu podatkiem dochodowym od soób fizycznych jest ograniczona w programie do 5.000,00 zł.")
                 txtPPK.Clear()
                 txtPPK.Select()
-                dblDodatkowyPrzychodPPK = Math.Round(0, 0, MidpointRounding.AwayFromZero)
+                dblDodatkowyPrzychodPPK = 0
             End If
 
             'Określenie wybranego roku i wskazania wartością właściwych pól 
@@ -136,10 +136,10 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 ' threshold counts. Example: amounts of 90000 against a threshold of 85528 leave
                 ' 4472.
                 If Math.Round(dblBrutto + dblWynagrodzenieChorobowe + dblDodatkowyPrzychodPPK + dblDodatkowyZUS - dblPrógSkali, 2, MidpointRounding.AwayFromZero) > 0 Then
-                    dblDochodPoPrzekroczeniu = Math.Round(dblBrutto + dblWynagrodzenieChorobowe + dblDodatkowyPrzychodPPK + dblDodatkowyZUS - dblPrógSkali, 2, MidpointRounding.AwayFromZero).ToString("n2")
+                    dblDochodPoPrzekroczeniu = Math.Round(dblBrutto + dblWynagrodzenieChorobowe + dblDodatkowyPrzychodPPK + dblDodatkowyZUS - dblPrógSkali, 2, MidpointRounding.AwayFromZero)
                     chbPrzekroczenieLimitu.Enabled = True
                 Else
-                    dblDochodPoPrzekroczeniu = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                    dblDochodPoPrzekroczeniu = 0
                     chbPrzekroczenieLimitu.Enabled = True
                 End If
             End If
@@ -149,8 +149,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
             If rdbDo26.Checked = False Then
                 chbPrzekroczenieLimitu.Checked = False
                 chbPrzekroczenieLimitu.Enabled = False
-                dblDotychczasowyPrzychod = Math.Round(0, 2, MidpointRounding.AwayFromZero)
-                dblDochodPoPrzekroczeniu = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                dblDotychczasowyPrzychod = 0
+                dblDochodPoPrzekroczeniu = 0
             End If
 
             'Sprawdzenie czy emerytalne i rentowe i ich ograniczenie
@@ -169,8 +169,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
                 'Ograniczenie podstawy ubezpieczenia emerytarnego i rentowego
                 If chbOgraniczenie.Checked = True Then
-                    lblLimitRoczny.Text = Format(OgraniczenieRok, "n2").ToString
-                    lblAktywnyRok.Text = cmbRok.Text.ToString
+                    lblLimitRoczny.Text = Format(OgraniczenieRok, "n2")
+                    lblAktywnyRok.Text = cmbRok.Text
 
                     'Jeżeli tylko jeden pracodawca
                     If rdbPracaJedna.Checked = True Then
@@ -179,7 +179,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         'Styczeń
                         Dim dblSt As Double
                         If txtStyczeń.Text = "" Then
-                            dblSt = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblSt = 0
                         Else
                             Double.TryParse(txtStyczeń.Text, dblSt)
                             dblSt = Math.Round(dblSt, 2, MidpointRounding.AwayFromZero)
@@ -187,7 +187,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         'Luty
                         Dim dblLt As Double
                         If txtLuty.Text = "" Then
-                            dblLt = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblLt = 0
                         Else
                             Double.TryParse(txtLuty.Text, dblLt)
                             dblLt = Math.Round(dblLt, 2, MidpointRounding.AwayFromZero)
@@ -195,7 +195,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         'Marzec
                         Dim dblMrz As Double
                         If txtMarzec.Text = "" Then
-                            dblMrz = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblMrz = 0
                         Else
                             Double.TryParse(txtMarzec.Text, dblMrz)
                             dblMrz = Math.Round(dblMrz, 2, MidpointRounding.AwayFromZero)
@@ -203,7 +203,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         'Kwiecień
                         Dim dblKw As Double
                         If txtKwiecień.Text = "" Then
-                            dblKw = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblKw = 0
                         Else
                             Double.TryParse(txtKwiecień.Text, dblKw)
                             dblKw = Math.Round(dblKw, 2, MidpointRounding.AwayFromZero)
@@ -211,7 +211,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         'Maj
                         Dim dblMj As Double
                         If txtMaj.Text = "" Then
-                            dblMj = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblMj = 0
                         Else
                             Double.TryParse(txtMaj.Text, dblMj)
                             dblMj = Math.Round(dblMj, 2, MidpointRounding.AwayFromZero)
@@ -219,7 +219,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         'Czerwiec
                         Dim dblCzr As Double
                         If txtCzerwiec.Text = "" Then
-                            dblCzr = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblCzr = 0
                         Else
                             Double.TryParse(txtCzerwiec.Text, dblCzr)
                             dblCzr = Math.Round(dblCzr, 2, MidpointRounding.AwayFromZero)
@@ -227,7 +227,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         'Lipiec
                         Dim dblLp As Double
                         If txtLipiec.Text = "" Then
-                            dblLp = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblLp = 0
                         Else
                             Double.TryParse(txtLipiec.Text, dblLp)
                             dblLp = Math.Round(dblLp, 2, MidpointRounding.AwayFromZero)
@@ -235,7 +235,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         'Sierpień
                         Dim dblSrp As Double
                         If txtSierpień.Text = "" Then
-                            dblSrp = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblSrp = 0
                         Else
                             Double.TryParse(txtSierpień.Text, dblSrp)
                             dblSrp = Math.Round(dblSrp, 2, MidpointRounding.AwayFromZero)
@@ -243,7 +243,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         'Wrzesień
                         Dim dblWrz As Double
                         If txtWrzesień.Text = "" Then
-                            dblWrz = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblWrz = 0
                         Else
                             Double.TryParse(txtWrzesień.Text, dblWrz)
                             dblWrz = Math.Round(dblWrz, 2, MidpointRounding.AwayFromZero)
@@ -251,7 +251,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         'Październik
                         Dim dblPdz As Double
                         If txtPaździernik.Text = "" Then
-                            dblPdz = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblPdz = 0
                         Else
                             Double.TryParse(txtPaździernik.Text, dblPdz)
                             dblPdz = Math.Round(dblPdz, 2, MidpointRounding.AwayFromZero)
@@ -259,7 +259,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         'Listopad
                         Dim dblLst As Double
                         If txtListopad.Text = "" Then
-                            dblLst = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblLst = 0
                         Else
                             Double.TryParse(txtListopad.Text, dblLst)
                             dblLst = Math.Round(dblLst, 2, MidpointRounding.AwayFromZero)
@@ -271,38 +271,38 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         ' field whose text does not parse counts as 0, because TryParse sets its
                         ' result to 0 on failure.
                         SumaRoku = Math.Round(SumaRoku, 2, MidpointRounding.AwayFromZero)
-                        lblSumaRoku.Text = Format(SumaRoku, "n2").ToString
+                        lblSumaRoku.Text = Format(SumaRoku, "n2")
 
                         'Sprawdzenie i określenie opisów i przekroczonej kwoty
                         If SumaRoku > OgraniczenieRok Then
                             lblOgraniczenieMiesięczneTekst.Text = "Przekroczenie limitu rocznego nastąpiło już w poprzednich miesiącach!"
-                            lblPrzekroczenieRóżnica.Text = Format(Math.Round(SumaRoku + dblBrutto + dblDodatkowyZUS - OgraniczenieRok, 2, MidpointRounding.AwayFromZero), "n2").ToString
+                            lblPrzekroczenieRóżnica.Text = Format(Math.Round(SumaRoku + dblBrutto + dblDodatkowyZUS - OgraniczenieRok, 2, MidpointRounding.AwayFromZero), "n2")
                             lblLimit.Text = ""
                             WpiszOpisy()
                             ' Once the earlier months alone pass the cap, the pension and
                             ' disability base for this month is 0.
-                            dblPodstawaUbezpieczeniaEmerytRent = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblPodstawaUbezpieczeniaEmerytRent = 0
                         Else
                             Double.TryParse(SumaRoku + dblBrutto + dblDodatkowyZUS - OgraniczenieRok, Przekroczenie)
                             Przekroczenie = Math.Round(Przekroczenie, 2, MidpointRounding.AwayFromZero)
                             If Przekroczenie <= 0 Then
-                                Przekroczenie = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                                Przekroczenie = 0
                                 lblOgraniczenieMiesięczneTekst.Text = "Kwota limitu nie została jeszcze przekroczona!"
-                                lblPrzekroczenieRóżnica.Text = Format(Przekroczenie, "n2").ToString
+                                lblPrzekroczenieRóżnica.Text = Format(Przekroczenie, "n2")
                                 lblLimit.Text = ""
                                 KasujOpisy()
                                 dblPodstawaUbezpieczeniaEmerytRent = Math.Round(dblBrutto + dblDodatkowyZUS, 2, MidpointRounding.AwayFromZero)
                             Else
 
                                 WpiszOpisy()
-                                lblPrzekroczenieRóżnica.Text = Format(Przekroczenie, "n2").ToString
+                                lblPrzekroczenieRóżnica.Text = Format(Przekroczenie, "n2")
                                 lblOgraniczenieMiesięczneTekst.Text = "Ograniczenie podstawy ubezpieczeń emerytalno-rentowych w b. m. do kwoty:"
                                 ' With one employer the base is the room left under the cap after
                                 ' the earlier months. Example: a cap of 157770, earlier months of
                                 ' 150000 and 10000 this month give an excess of 2230 and a base of
                                 ' 7770.
                                 dblPodstawaUbezpieczeniaEmerytRent = Math.Round(OgraniczenieRok - SumaRoku, 2, MidpointRounding.AwayFromZero)
-                                lblLimit.Text = Format(dblPodstawaUbezpieczeniaEmerytRent, "n2").ToString
+                                lblLimit.Text = Format(dblPodstawaUbezpieczeniaEmerytRent, "n2")
                             End If
                         End If
 
@@ -315,7 +315,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
                         'Suma dotychczasowych pracodawców
                         If txtSumaWszystkichPracodawców.Text = "" Then
-                            SumaUWieluPracodawców = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            SumaUWieluPracodawców = 0
                         Else
                             Double.TryParse(txtSumaWszystkichPracodawców.Text, SumaUWieluPracodawców)
                             SumaUWieluPracodawców = Math.Round(SumaUWieluPracodawców, 2, MidpointRounding.AwayFromZero)
@@ -323,7 +323,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
                         'Przychód u drugiego pracodawcy
                         If txtPrzychódDrugiegoPracodawcy.Text = "" Then
-                            PrzychódUDrugiego = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            PrzychódUDrugiego = 0
                         Else
                             Double.TryParse(txtPrzychódDrugiegoPracodawcy.Text, PrzychódUDrugiego)
                             PrzychódUDrugiego = Math.Round(PrzychódUDrugiego, 2, MidpointRounding.AwayFromZero)
@@ -332,22 +332,22 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         'Sprawdzenie i określenie opisów i przekroczonej kwoty
                         If SumaUWieluPracodawców > OgraniczenieRok Then
                             lblOgraniczenieMiesięczneTekst.Text = "Przekroczenie limitu rocznego nastąpiło już w poprzednich miesiącach!"
-                            lblPrzekroczenieRóżnica.Text = Format(Math.Round(SumaUWieluPracodawców + dblBrutto + dblDodatkowyZUS - OgraniczenieRok, 2, MidpointRounding.AwayFromZero), "n2").ToString
+                            lblPrzekroczenieRóżnica.Text = Format(Math.Round(SumaUWieluPracodawców + dblBrutto + dblDodatkowyZUS - OgraniczenieRok, 2, MidpointRounding.AwayFromZero), "n2")
                             lblLimit.Text = ""
                             WpiszOpisy()
-                            dblPodstawaUbezpieczeniaEmerytRent = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                            dblPodstawaUbezpieczeniaEmerytRent = 0
                         Else
                             Double.TryParse(SumaUWieluPracodawców + PrzychódUDrugiego + dblBrutto + dblDodatkowyZUS - OgraniczenieRok, Przekroczenie)
                             Przekroczenie = Math.Round(Przekroczenie, 2, MidpointRounding.AwayFromZero)
                             If Przekroczenie <= 0 Then
                                 lblOgraniczenieMiesięczneTekst.Text = "Kwota limitu nie została jeszcze przekroczona!"
-                                lblPrzekroczenieRóżnica.Text = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                                lblPrzekroczenieRóżnica.Text = 0
                                 lblLimit.Text = ""
                                 KasujOpisy()
                                 dblPodstawaUbezpieczeniaEmerytRent = Math.Round(dblBrutto + dblDodatkowyZUS, 2, MidpointRounding.AwayFromZero)
                             Else
 
-                                lblPrzekroczenieRóżnica.Text = Format(Przekroczenie, "n2").ToString
+                                lblPrzekroczenieRóżnica.Text = Format(Przekroczenie, "n2")
 
                                 ' With several employers the excess over the annual cap is split
                                 ' between this employer and the second one in proportion to their
@@ -362,7 +362,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 Limit = Math.Round(Limit, 2, MidpointRounding.AwayFromZero)
 
                                 lblOgraniczenieMiesięczneTekst.Text = "Ograniczenie podstawy ubezpieczeń emerytalno-rentowych w b. m. do kwoty:"
-                                lblLimit.Text = Format(Limit, "n2").ToString
+                                lblLimit.Text = Format(Limit, "n2")
                                 WpiszOpisy()
                                 dblPodstawaUbezpieczeniaEmerytRent = Math.Round(Limit, 2, MidpointRounding.AwayFromZero)
 
@@ -400,37 +400,37 @@ Partial Public Class frmKalkulatorWynagrodzeń
             Else
                 ' Without pension and disability insurance, all three social bases are 0,
                 ' including sickness and accident, whatever their own boxes say.
-                dblPodstawaUbezpieczeniaEmerytRent = Math.Round(0, 2, MidpointRounding.AwayFromZero)
-                dblPodstawaChorobowego = Math.Round(0, 2, MidpointRounding.AwayFromZero)
-                dblPodstawaWypadkowa = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                dblPodstawaUbezpieczeniaEmerytRent = 0
+                dblPodstawaChorobowego = 0
+                dblPodstawaWypadkowa = 0
             End If
 
             ' The same, possibly capped, base drives both the employee and the employer pension
             ' and disability contributions.
-            lblPodstawER.Text = Format(dblPodstawaUbezpieczeniaEmerytRent, "n2").ToString
-            lblPodstawaERPracodawcy.Text = Format(dblPodstawaUbezpieczeniaEmerytRent, "n2").ToString
-            lblPodstawChorobowych.Text = Format(dblPodstawaChorobowego, "n2").ToString
-            lblPodstawaWypadkowaPracodawcy.Text = Format(dblPodstawaWypadkowa, "n2").ToString
+            lblPodstawER.Text = Format(dblPodstawaUbezpieczeniaEmerytRent, "n2")
+            lblPodstawaERPracodawcy.Text = Format(dblPodstawaUbezpieczeniaEmerytRent, "n2")
+            lblPodstawChorobowych.Text = Format(dblPodstawaChorobowego, "n2")
+            lblPodstawaWypadkowaPracodawcy.Text = Format(dblPodstawaWypadkowa, "n2")
 
 
             'Ubezpieczenie emerytalne
             dblUbezpieczenieEmerytalne = Math.Round(0.0976 * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
-            lblEmerytalne.Text = Format(dblUbezpieczenieEmerytalne, "n2").ToString
+            lblEmerytalne.Text = Format(dblUbezpieczenieEmerytalne, "n2")
             ' The employer pays the same 9.76% as the employee. On 6000 that is 585.60 each.
             dblUbezpieczenieEmerytalnePr = Math.Round(0.0976 * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
-            lblEmerytalnePracod.Text = Format(dblUbezpieczenieEmerytalnePr, "n2").ToString
+            lblEmerytalnePracod.Text = Format(dblUbezpieczenieEmerytalnePr, "n2")
 
             'Ubezpieczenie rentowe
             dblUbezpieczenieRentowe = Math.Round(0.015 * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
-            lblRentowe.Text = Format(dblUbezpieczenieRentowe, "n2").ToString
+            lblRentowe.Text = Format(dblUbezpieczenieRentowe, "n2")
             ' The employer's disability rate is 6.5% and the employee's is 1.5%. On 6000 that is
             ' 390.00 against 90.00.
             dblUbezpieczenieRentowePr = Math.Round(0.065 * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
-            lblRentowePracod.Text = Format(dblUbezpieczenieRentowePr, "n2").ToString
+            lblRentowePracod.Text = Format(dblUbezpieczenieRentowePr, "n2")
 
             'Ubezpieczenie chorobowe
             dblUbezpieczenieChorobowe = Math.Round(0.0245 * dblPodstawaChorobowego, 2, MidpointRounding.AwayFromZero)
-            lblChorobowe.Text = Format(dblUbezpieczenieChorobowe, "n2").ToString
+            lblChorobowe.Text = Format(dblUbezpieczenieChorobowe, "n2")
 
             'Ubezpieczenie wypadkowe pracodawcy
             Double.TryParse(nmrStopa.Value, dblStawkaWypadkowa)
@@ -439,10 +439,10 @@ Partial Public Class frmKalkulatorWynagrodzeń
             lblWypadkoweTekst.Text = "Ubezpieczenie wypadkowe " & dblStawkaWypadkowa & " %"
             dblStawkaWypadkowa = Math.Round(dblStawkaWypadkowa, 2, MidpointRounding.AwayFromZero)
             dblUbezpieczenieWypadkowe = Math.Round((dblStawkaWypadkowa / 100) * dblPodstawaWypadkowa, 2, MidpointRounding.AwayFromZero)
-            lblWypadkowe.Text = Format(dblUbezpieczenieWypadkowe, "n2").ToString
+            lblWypadkowe.Text = Format(dblUbezpieczenieWypadkowe, "n2")
 
-            lblSumaSpolecznego.Text = Format(Math.Round(dblUbezpieczenieEmerytalne + dblUbezpieczenieRentowe + dblUbezpieczenieChorobowe, 2, MidpointRounding.AwayFromZero), "n2").ToString
-            lblSumaSpołecznychPracod.Text = Format(Math.Round(dblUbezpieczenieEmerytalnePr + dblUbezpieczenieRentowePr + dblUbezpieczenieWypadkowe, 2, MidpointRounding.AwayFromZero), "n2").ToString
+            lblSumaSpolecznego.Text = Format(Math.Round(dblUbezpieczenieEmerytalne + dblUbezpieczenieRentowe + dblUbezpieczenieChorobowe, 2, MidpointRounding.AwayFromZero), "n2")
+            lblSumaSpołecznychPracod.Text = Format(Math.Round(dblUbezpieczenieEmerytalnePr + dblUbezpieczenieRentowePr + dblUbezpieczenieWypadkowe, 2, MidpointRounding.AwayFromZero), "n2")
 
 
             ' The nominal employee rate is 9.76 pension plus 1.5 disability, giving 11.26.
@@ -472,12 +472,12 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 ' 465.97.
                 dblPodstawaUbezpieczeniaZdrowotnego = Math.Round(dblBrutto + dblWynagrodzenieChorobowe + dblDodatkowyZUS - dblUbezpieczenieEmerytalne - dblUbezpieczenieRentowe - dblUbezpieczenieChorobowe, 2, MidpointRounding.AwayFromZero)
             Else
-                dblPodstawaUbezpieczeniaZdrowotnego = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                dblPodstawaUbezpieczeniaZdrowotnego = 0
             End If
-            lblPodstawaZdrowotnego.Text = Format(dblPodstawaUbezpieczeniaZdrowotnego, "n2").ToString
+            lblPodstawaZdrowotnego.Text = Format(dblPodstawaUbezpieczeniaZdrowotnego, "n2")
 
             dblUbezpieczenieZdrowotne = Math.Round(0.09 * dblPodstawaUbezpieczeniaZdrowotnego, 2, MidpointRounding.AwayFromZero)
-            lblZdrowotne.Text = Format(dblUbezpieczenieZdrowotne, "n2").ToString
+            lblZdrowotne.Text = Format(dblUbezpieczenieZdrowotne, "n2")
             ' Only 7.75% of the same base is deducted from tax, while 9% is paid. With a base of
             ' 5177.40 this is 401.25.
             dblUbezpieczenieZdrowotneOdliczane = Math.Round(0.0775 * dblPodstawaUbezpieczeniaZdrowotnego, 2, MidpointRounding.AwayFromZero)
@@ -490,24 +490,24 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 ' Labour Fund at 2.45% is 147.00 and FGSP at 0.1% is 6.00.
                 dblPodstawaFunduszy = Math.Round(dblBrutto + dblDodatkowyZUS, 2, MidpointRounding.AwayFromZero)
             Else
-                dblPodstawaFunduszy = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                dblPodstawaFunduszy = 0
             End If
             If chbFunduszPracy.Checked = True Then
                 dblFunduszPracy = Math.Round(0.0245 * dblPodstawaFunduszy, 2, MidpointRounding.AwayFromZero)
             Else
-                dblFunduszPracy = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                dblFunduszPracy = 0
             End If
             If chbFundGwarŚwiadPrac.Checked = True Then
                 dblFGSP = Math.Round(0.001 * dblPodstawaFunduszy, 2, MidpointRounding.AwayFromZero)
             Else
-                dblFGSP = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                dblFGSP = 0
             End If
-            lblPodstawaFunduszy.Text = Format(dblPodstawaFunduszy, "n2").ToString
-            lblFunduszPracy.Text = Format(dblFunduszPracy, "n2").ToString
-            lblFGŚP.Text = Format(dblFGSP, "n2").ToString
+            lblPodstawaFunduszy.Text = Format(dblPodstawaFunduszy, "n2")
+            lblFunduszPracy.Text = Format(dblFunduszPracy, "n2")
+            lblFGŚP.Text = Format(dblFGSP, "n2")
 
             dblSumaFunduszy = Math.Round(dblFunduszPracy + dblFGSP, 2, MidpointRounding.AwayFromZero)
-            lblSumaFunduszy.Text = Format(dblSumaFunduszy, "n2").ToString
+            lblSumaFunduszy.Text = Format(dblSumaFunduszy, "n2")
 
 
             'Fundusz Emerytur Pomostowych
@@ -516,11 +516,11 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 ' under the same annual cap. 1.5% of 6000 is 90.00.
                 dblPodstawaFEP = Math.Round(dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
             Else
-                dblPodstawaFEP = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                dblPodstawaFEP = 0
             End If
-            lblPodstawaFunduszFEP.Text = Format(dblPodstawaFEP, "n2").ToString
+            lblPodstawaFunduszFEP.Text = Format(dblPodstawaFEP, "n2")
             dblFEP = Math.Round(0.015 * dblPodstawaFEP, 2, MidpointRounding.AwayFromZero)
-            lblFunduszFEP.Text = Format(dblFEP, "n2").ToString
+            lblFunduszFEP.Text = Format(dblFEP, "n2")
 
             'PPK
             dblPodstawaPPK = Math.Round(dblBrutto + dblDodatkowyZUS, 2, MidpointRounding.AwayFromZero)
@@ -537,11 +537,11 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 dblPPKPracownika = Math.Round(dblStawkaPPKPracownika * dblPodstawaPPK, 2, MidpointRounding.AwayFromZero)
                 dblPPKPracodawcy = Math.Round(dblStawkaPPKPracodawcy * dblPodstawaPPK, 2, MidpointRounding.AwayFromZero)
             Else
-                dblPPKPracownika = Math.Round(0, 2, MidpointRounding.AwayFromZero)
-                dblPPKPracodawcy = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                dblPPKPracownika = 0
+                dblPPKPracodawcy = 0
             End If
-            lblPPKPracownika.Text = Format(dblPPKPracownika, "n2").ToString
-            lblPPKPracodawcy.Text = Format(dblPPKPracodawcy, "n2").ToString
+            lblPPKPracownika.Text = Format(dblPPKPracownika, "n2")
+            lblPPKPracodawcy.Text = Format(dblPPKPracodawcy, "n2")
 
             'Kwota koszty uzyskania przychodów
             If rdbPraca.Checked = True Then
@@ -606,16 +606,16 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
             ' Under 26 the costs shown and used for the actual income are 0.
             If rdbDo26.Checked = True Then
-                dblKwotaKUP = Math.Round(0, 0, MidpointRounding.AwayFromZero)
+                dblKwotaKUP = 0
             End If
-            lblKUP.Text = Format(dblKwotaKUP, "n2").ToString
+            lblKUP.Text = Format(dblKwotaKUP, "n2")
 
             'Dochód gdy do 26 lat, bez przekroczenia progu podatkowego
             If rdbDo26.Checked = True And chbPrzekroczenieLimitu.Checked = False Then
                 If Math.Round(dblBrutto + dblWynagrodzenieChorobowe + dblDodatkowyPrzychodPPK + dblDodatkowyZUS - dblPrógSkali, 2, MidpointRounding.AwayFromZero) > 0 Then
-                    dblDochodPoPrzekroczeniu = Math.Round(dblBrutto + dblWynagrodzenieChorobowe + dblDodatkowyPrzychodPPK + dblDodatkowyZUS - dblPrógSkali, 2, MidpointRounding.AwayFromZero).ToString("n2")
+                    dblDochodPoPrzekroczeniu = Math.Round(dblBrutto + dblWynagrodzenieChorobowe + dblDodatkowyPrzychodPPK + dblDodatkowyZUS - dblPrógSkali, 2, MidpointRounding.AwayFromZero)
                 Else
-                    dblDochodPoPrzekroczeniu = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                    dblDochodPoPrzekroczeniu = 0
                 End If
                 ' Under 26, income is the extra taxable amount plus the part above the threshold,
                 ' rounded to whole zloty. Pay below the threshold adds nothing.
@@ -628,7 +628,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 ' With the threshold box checked, dblDotychczasowyPrzychod is added to this
                 ' month's amounts before the comparison.
                 If Math.Round(dblBrutto + dblWynagrodzenieChorobowe + dblDodatkowyPrzychodPPK + dblDodatkowyZUS + dblDotychczasowyPrzychod, 2, MidpointRounding.AwayFromZero) <= dblPrógSkali Then
-                    dblDochodPoPrzekroczeniu = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                    dblDochodPoPrzekroczeniu = 0
                 Else
                     dblDochodPoPrzekroczeniu = Math.Round(dblBrutto + dblWynagrodzenieChorobowe + dblDodatkowyPrzychodPPK + dblDodatkowyZUS + dblDotychczasowyPrzychod - dblPrógSkali, 2, MidpointRounding.AwayFromZero)
                 End If
@@ -636,8 +636,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
             End If
 
             If rdbDo26.Checked = False Then
-                dblDotychczasowyPrzychod = Math.Round(0, 2, MidpointRounding.AwayFromZero)
-                dblDochodPoPrzekroczeniu = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+                dblDotychczasowyPrzychod = 0
+                dblDochodPoPrzekroczeniu = 0
 
                 ' Income is rounded to whole zloty before the tax rate is applied. Example: 6000
                 ' gross, 250 costs and 822.60 of employee social contributions give 4927.40,
@@ -653,19 +653,19 @@ Partial Public Class frmKalkulatorWynagrodzeń
             If chbRozliczenieRyczaltowe.Checked = True Then dblDochod = Math.Round(dblBrutto + dblDodatkowyPrzychodPPK, 0, MidpointRounding.AwayFromZero)
 
             'Ograniczenie dochodu do wartości zero
-            If dblDochod < 0 Then dblDochod = Math.Round(0, 2, MidpointRounding.AwayFromZero)
-            If dblDochódHipotetyczny < 0 Then dblDochódHipotetyczny = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+            If dblDochod < 0 Then dblDochod = 0
+            If dblDochódHipotetyczny < 0 Then dblDochódHipotetyczny = 0
 
-            lblDochód.Text = Format(dblDochod, "n0").ToString
+            lblDochód.Text = Format(dblDochod, "n0")
 
             'Stawa podatku dochodowego
             If rdbStawka17.Checked = True Then dblStawkaPodatku = 0.17
             If rdbStawka32.Checked = True Then dblStawkaPodatku = 0.32
-            lblStawkaPodatku.Text = Format(dblStawkaPodatku * 100, "n0").ToString & " %"
+            lblStawkaPodatku.Text = Format(dblStawkaPodatku * 100, "n0") & " %"
 
             'Kwota zmniejszająca podatek
             If rdbCywilnoprawna.Checked = True Or rdbODzielo.Checked = True Then
-                dblKwotaZmniejszająca = Math.Round(0, 0, MidpointRounding.AwayFromZero)
+                dblKwotaZmniejszająca = 0
             End If
             If rdbPraca.Checked = True Then
                 If chbKwotaZmniejszająca.Checked = True Then
@@ -677,7 +677,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 End If
             End If
             dblKwotaZmniejszająca = Math.Round(dblKwotaZmniejszająca, 2, MidpointRounding.AwayFromZero)
-            lblKwotaZmniejszającaPodatek.Text = Format(dblKwotaZmniejszająca, "n2").ToString
+            lblKwotaZmniejszającaPodatek.Text = Format(dblKwotaZmniejszająca, "n2")
 
             'Podatek dochodowy
 
@@ -694,14 +694,14 @@ Partial Public Class frmKalkulatorWynagrodzeń
             End If
 
             'Ograniczenie podatku dochodowego do wartości zero
-            If dblPDOF < 0 Then dblPDOF = Math.Round(0, 0, MidpointRounding.AwayFromZero)
-            If dblPDOFHipotetyczny < 0 Then dblPDOFHipotetyczny = Math.Round(0, 0, MidpointRounding.AwayFromZero)
+            If dblPDOF < 0 Then dblPDOF = 0
+            If dblPDOFHipotetyczny < 0 Then dblPDOFHipotetyczny = 0
 
             'Gdy umowa na rzecz pracy i ryczałt podatek dochodowy
-            If chbRozliczenieRyczaltowe.Checked = True Then dblPDOFHipotetyczny = Math.Round(0, 0, MidpointRounding.AwayFromZero)
+            If chbRozliczenieRyczaltowe.Checked = True Then dblPDOFHipotetyczny = 0
 
-            lblPodatekDochodowy.Text = Format(dblPDOF, "n2").ToString
-            lblPodatekHipotetyczny.Text = Format(dblPDOFHipotetyczny, "n2").ToString
+            lblPodatekDochodowy.Text = Format(dblPDOF, "n2")
+            lblPodatekHipotetyczny.Text = Format(dblPDOFHipotetyczny, "n2")
 
             'Sprawdzanie czy jest możliwe odliczenie składki zdrowotnej od należnego podatku
             If chbRozliczenieRyczaltowe.Checked = False Then
@@ -711,7 +711,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 ' 300.00.
                 If dblUbezpieczenieZdrowotne > dblPDOFHipotetyczny Then
                     dblUbezpieczenieZdrowotne = dblPDOFHipotetyczny
-                    lblZdrowotne.Text = Format(dblUbezpieczenieZdrowotne, "n2").ToString
+                    lblZdrowotne.Text = Format(dblUbezpieczenieZdrowotne, "n2")
                     lblZdrowotneOgraniczone.Text = "! Ograniczone !"
                 Else
                     lblZdrowotneOgraniczone.Text = ""
@@ -727,15 +727,15 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 ' Under 26 no health contribution is deducted from tax, although health is still
                 ' paid in full.
                 If rdbDo26.Checked = True Then
-                    dblUbezpieczenieZdrowotneOdliczane = Math.Round(0, 0, MidpointRounding.AwayFromZero)
+                    dblUbezpieczenieZdrowotneOdliczane = 0
                     lblZdrowotneOdliczOgraniczone.Text = "! Ograniczone !"
                 End If
             Else
-                dblUbezpieczenieZdrowotneOdliczane = Math.Round(0, 0, MidpointRounding.AwayFromZero)
+                dblUbezpieczenieZdrowotneOdliczane = 0
                 lblZdrowotneOdliczOgraniczone.Text = ""
                 lblZdrowotneOgraniczone.Text = ""
             End If
-            lblZdrowotneOdliczane.Text = Format(dblUbezpieczenieZdrowotneOdliczane, "n2").ToString
+            lblZdrowotneOdliczane.Text = Format(dblUbezpieczenieZdrowotneOdliczane, "n2")
 
             ' The advance is the tax less the deductible health contribution, rounded to whole
             ' zloty. Continuing the example: 793.83 − 401.25 = 392.58, rounded to 393.
@@ -748,7 +748,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 lblPodatekOgraniczony.Text = ""
             End If
 
-            lblZaliczka.Text = Format(dblPDOFDoZaplaty, "n0").ToString
+            lblZaliczka.Text = Format(dblPDOFDoZaplaty, "n0")
 
             'Wynagrodzenie netto
             dblNetto = Math.Round(dblBrutto + dblWynagrodzenieChorobowe - dblUbezpieczenieEmerytalne - dblUbezpieczenieRentowe - dblUbezpieczenieChorobowe - dblUbezpieczenieZdrowotne - dblPDOFDoZaplaty - dblPPKPracownika, 2, MidpointRounding.AwayFromZero)
@@ -757,9 +757,9 @@ Partial Public Class frmKalkulatorWynagrodzeń
             ' extra taxable income raise contributions and tax but are not added to the pay.
             ' Continuing the example with no PPK: 6000 − 822.60 − 465.97 − 393 = 4318.43. A
             ' negative result shows as 0.
-            If dblNetto < 0 Then dblNetto = Math.Round(0, 0, MidpointRounding.AwayFromZero)
+            If dblNetto < 0 Then dblNetto = 0
 
-            txtNetto.Text = Format(dblNetto, "n2").ToString
+            txtNetto.Text = Format(dblNetto, "n2")
 
             'Suma ubezpieczen i funduszyw 
             dblSumaSpolecznych = Math.Round(dblUbezpieczenieEmerytalne + dblUbezpieczenieEmerytalnePr + dblUbezpieczenieRentowe + dblUbezpieczenieRentowePr + dblUbezpieczenieChorobowe + dblUbezpieczenieWypadkowe, 2, MidpointRounding.AwayFromZero)
@@ -769,16 +769,16 @@ Partial Public Class frmKalkulatorWynagrodzeń
             ' parts, and health after any capping.
             dblSumaCalegoZUS = Math.Round(dblSumaSpolecznych + dblSumaFunduszy + dblSumaPPK + dblUbezpieczenieZdrowotne, 2, MidpointRounding.AwayFromZero)
 
-            lblSpoleczneRazem.Text = Format(dblSumaSpolecznych, "n2").ToString
-            lblZdrowotneRazem.Text = Format(dblUbezpieczenieZdrowotne, "n2").ToString
-            lblFunduszeRazem.Text = Format(dblSumaFunduszy, "n2").ToString
-            lblSumaPPK.Text = Format(dblSumaPPK, "n2").ToString
-            lblZUSRazem.Text = Format(dblSumaCalegoZUS, "n2").ToString
-            lblBruttoRazem.Text = Format(dblBrutto + dblWynagrodzenieChorobowe, "n2").ToString
-            lblNarzutRazem.Text = Format(Math.Round(dblUbezpieczenieEmerytalnePr + dblUbezpieczenieRentowePr + dblUbezpieczenieWypadkowe + dblFunduszPracy + dblFGSP + dblFEP + dblPPKPracodawcy, 2, MidpointRounding.AwayFromZero), "n2").ToString
+            lblSpoleczneRazem.Text = Format(dblSumaSpolecznych, "n2")
+            lblZdrowotneRazem.Text = Format(dblUbezpieczenieZdrowotne, "n2")
+            lblFunduszeRazem.Text = Format(dblSumaFunduszy, "n2")
+            lblSumaPPK.Text = Format(dblSumaPPK, "n2")
+            lblZUSRazem.Text = Format(dblSumaCalegoZUS, "n2")
+            lblBruttoRazem.Text = Format(dblBrutto + dblWynagrodzenieChorobowe, "n2")
+            lblNarzutRazem.Text = Format(Math.Round(dblUbezpieczenieEmerytalnePr + dblUbezpieczenieRentowePr + dblUbezpieczenieWypadkowe + dblFunduszPracy + dblFGSP + dblFEP + dblPPKPracodawcy, 2, MidpointRounding.AwayFromZero), "n2")
             ' The total cost counts gross pay without sickness pay, plus the employer pension,
             ' disability, accident, fund and PPK charges.
-            lblKosztyRazem.Text = Format(Math.Round(dblBrutto + dblUbezpieczenieEmerytalnePr + dblUbezpieczenieRentowePr + dblUbezpieczenieWypadkowe + dblFunduszPracy + dblFGSP + dblFEP + dblPPKPracodawcy, 2, MidpointRounding.AwayFromZero), "n2").ToString
+            lblKosztyRazem.Text = Format(Math.Round(dblBrutto + dblUbezpieczenieEmerytalnePr + dblUbezpieczenieRentowePr + dblUbezpieczenieWypadkowe + dblFunduszPracy + dblFGSP + dblFEP + dblPPKPracodawcy, 2, MidpointRounding.AwayFromZero), "n2")
 
             'Symulacja
             Symulacja()

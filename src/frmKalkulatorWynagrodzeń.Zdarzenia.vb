@@ -56,8 +56,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
         ' Non-numeric gross is replaced by 0, shown in the culture's two-decimal format.
         If IsNumeric(Me.txtBrutto.Text) = False Then
 
-            dblBrutto = Math.Round(0, 2, MidpointRounding.AwayFromZero)
-            txtBrutto.Text = Format(dblBrutto, "n2").ToString
+            dblBrutto = 0
+            txtBrutto.Text = Format(dblBrutto, "n2")
         End If
         Wylicz()
     End Sub
@@ -65,12 +65,12 @@ Partial Public Class frmKalkulatorWynagrodzeń
         ' Non-numeric or empty sick pay is replaced by 0.
         If IsNumeric(Me.txtWynagrodzenieChorobowe.Text) = False Then
 
-            dblWynagrodzenieChorobowe = Math.Round(0.00, 2, MidpointRounding.AwayFromZero)
-            txtWynagrodzenieChorobowe.Text = Format(dblWynagrodzenieChorobowe, "n2").ToString
+            dblWynagrodzenieChorobowe = 0
+            txtWynagrodzenieChorobowe.Text = Format(dblWynagrodzenieChorobowe, "n2")
         End If
         If txtWynagrodzenieChorobowe.Text = "" Then
             txtWynagrodzenieChorobowe.Text = "0,00"
-            dblWynagrodzenieChorobowe = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+            dblWynagrodzenieChorobowe = 0
         End If
         Wylicz()
 
@@ -144,7 +144,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
             ' stores 0.
             If Math.Round(dblBrutto + dblWynagrodzenieChorobowe + dblDodatkowyPrzychodPPK + dblDodatkowyZUS - dblPrógSkali, 2, MidpointRounding.AwayFromZero) > 0 Then
 
-                dblDochodPoPrzekroczeniu = Math.Round(dblBrutto + dblWynagrodzenieChorobowe + dblDodatkowyPrzychodPPK + dblDodatkowyZUS - dblPrógSkali, 2, MidpointRounding.AwayFromZero).ToString("n2")
+                dblDochodPoPrzekroczeniu = Math.Round(dblBrutto + dblWynagrodzenieChorobowe + dblDodatkowyPrzychodPPK + dblDodatkowyZUS - dblPrógSkali, 2, MidpointRounding.AwayFromZero)
                 chbPrzekroczenieLimitu.Enabled = True
 
             Else
@@ -168,8 +168,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
             chbPrzekroczenieLimitu.Checked = False
             chbPrzekroczenieLimitu.Enabled = False
-            dblDotychczasowyPrzychod = Math.Round(0, 2, MidpointRounding.AwayFromZero)
-            dblDochodPoPrzekroczeniu = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+            dblDotychczasowyPrzychod = 0
+            dblDochodPoPrzekroczeniu = 0
 
         End If
 
@@ -202,13 +202,13 @@ Partial Public Class frmKalkulatorWynagrodzeń
         strKwotaNetto = InputBox("Podaj kwotę wynagrodzenia netto:", "Wynagrodzenie netto")
 
         If strKwotaNetto = "" Then
-            dblBrutto = Decimal.Zero
+            dblBrutto = 0
             Wylicz()
 
         Else
             If IsNumeric(strKwotaNetto) = False Then
                 MsgBox("Podana wartość jest nieprawidłowa. Należy podać wartość liczbową!")
-                dblBrutto = Decimal.Zero
+                dblBrutto = 0
                 Wylicz()
 
             Else
@@ -218,15 +218,15 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
                 If dblNetto < 0 Then
                     MsgBox("Wynagrodzenie netto musi być liczbą większą od 0!")
-                    dblNetto = Math.Round(0, 0, MidpointRounding.AwayFromZero)
-                    dblBrutto = Decimal.Zero
+                    dblNetto = 0
+                    dblBrutto = 0
                     txtBrutto.Select()
                     Wylicz()
                 Else
                     If dblNetto > 250000 Then
                         MsgBox("Uwaga! Kwota wynagrodzenia netto musi być nie większa niż 250.000,00 zł.")
-                        dblNetto = Math.Round(0, 0, MidpointRounding.AwayFromZero)
-                        dblBrutto = Decimal.Zero
+                        dblNetto = 0
+                        dblBrutto = 0
                         txtBrutto.Select()
                         Wylicz()
 
@@ -556,7 +556,7 @@ nowepetla:
         ' digit or separator, Ctrl shortcuts included, is refused at the end.
         If e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
-        ElseIf sep = ",".ToString Then
+        ElseIf sep = "," Then
 
             ' Both '.' and ',' become the culture's separator before the checks, so either key
             ' types it.
@@ -564,14 +564,14 @@ nowepetla:
                 e.KeyChar = ","
             End If
             ' Only one separator is allowed, and never as the first character.
-            If e.KeyChar = ",".ToString And ((TryCast(sender, TextBox)).Text.Contains(",")) Then
+            If e.KeyChar = "," And (txtPole.Text.Contains(",")) Then
                 e.Handled = True
 
             End If
-            If e.KeyChar = ",".ToString And txtPole.SelectionStart = 0 Then
+            If e.KeyChar = "," And txtPole.SelectionStart = 0 Then
                 e.Handled = True
             End If
-            If e.KeyChar = "0".ToString And txtPole.SelectionStart = 1 Then
+            If e.KeyChar = "0" And txtPole.SelectionStart = 1 Then
                 If Microsoft.VisualBasic.Left(txtPole.Text, 1) = "0" Then
                     e.Handled = True
                 End If
@@ -579,7 +579,7 @@ nowepetla:
             End If
             ' A leading 0 may only be followed by the separator. With text "0" and the caret after
             ' it, "5" and "0" are refused and "," gives "0,".
-            If e.KeyChar <> ",".ToString And txtPole.SelectionStart = 1 Then
+            If e.KeyChar <> "," And txtPole.SelectionStart = 1 Then
                 If Microsoft.VisualBasic.Left(txtPole.Text, 1) = "0" Then
                     e.Handled = True
                 End If
@@ -592,28 +592,28 @@ nowepetla:
                     e.Handled = True
                 End If
             End If
-            If Char.IsDigit(e.KeyChar) Or e.KeyChar = ",".ToString Then
+            If Char.IsDigit(e.KeyChar) Or e.KeyChar = "," Then
                 MyBase.OnKeyPress(e)
             Else
                 e.Handled = True
             End If
         Else
             ' This mirrors the branch above, with '.' as the separator.
-            If e.KeyChar = ",".ToString Then
+            If e.KeyChar = "," Then
                 e.KeyChar = "."
             End If
-            If e.KeyChar = ".".ToString And ((TryCast(sender, TextBox)).Text.Contains(".")) Then
+            If e.KeyChar = "." And (txtPole.Text.Contains(".")) Then
                 e.Handled = True
             End If
-            If e.KeyChar = ".".ToString And txtPole.SelectionStart = 0 Then
+            If e.KeyChar = "." And txtPole.SelectionStart = 0 Then
                 e.Handled = True
             End If
-            If e.KeyChar = "0".ToString And txtPole.SelectionStart = 1 Then
+            If e.KeyChar = "0" And txtPole.SelectionStart = 1 Then
                 If Microsoft.VisualBasic.Left(txtPole.Text, 1) = "0" Then
                     e.Handled = True
                 End If
             End If
-            If e.KeyChar <> ".".ToString And txtPole.SelectionStart = 1 Then
+            If e.KeyChar <> "." And txtPole.SelectionStart = 1 Then
                 If Microsoft.VisualBasic.Left(txtPole.Text, 1) = "0" Then
                     e.Handled = True
                 End If
@@ -623,7 +623,7 @@ nowepetla:
                     e.Handled = True
                 End If
             End If
-            If Char.IsDigit(e.KeyChar) Or e.KeyChar = ",".ToString Or e.KeyChar = ".".ToString Then
+            If Char.IsDigit(e.KeyChar) Or e.KeyChar = "," Or e.KeyChar = "." Then
                 MyBase.OnKeyPress(e)
             Else
                 e.Handled = True
@@ -635,8 +635,8 @@ nowepetla:
 
     Private Sub chbPrzekroczenieLimitu_CheckedChanged(sender As Object, e As EventArgs) Handles chbPrzekroczenieLimitu.CheckedChanged
         If chbPrzekroczenieLimitu.Checked = False Then
-            dblDotychczasowyPrzychod = Decimal.Zero
-            dblDochodPoPrzekroczeniu = Decimal.Zero
+            dblDotychczasowyPrzychod = 0
+            dblDochodPoPrzekroczeniu = 0
             frmNadwyzkaPrzychodu.txtPrzychodZwolniony.Text = ""
         End If
 

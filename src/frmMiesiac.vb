@@ -159,7 +159,6 @@ Public Class frmMiesiac
                                 intIlośćGodzinNieprzepracowanych = intIlośćGodzinDoPrzepracowania - intIlośćGodzinPrzepracowanych
 
                                 'Zaokrąglenie--------------------------------------------
-                                System.Math.Round(New Decimal(intIlośćGodzinNieprzepracowanych), 2, MidpointRounding.AwayFromZero)
                                 ' Pay is cut by the hourly rate times the unworked hours and
                                 ' rounded to 2 places. Example: salary 5000, 168 required, 126
                                 ' worked gives 42 unworked, so 5000 - 5000 / 168 * 42 = 3750.00.
@@ -244,7 +243,7 @@ Public Class frmMiesiac
             End If
             'Jeżeli wprowdzany znak jest ',' i w polu już jest jakikolwiek znak rozdzielacza dziesiątkowwgo zablokuj prawo wprowadznia więcej niż
             'jeden width rozdzielacz dziesiątkowy ',' do pola tekstowego
-            If e.KeyChar = "," And (TryCast(sender, TextBox)).Text.Contains(",") Then
+            If e.KeyChar = "," And temp.Text.Contains(",") Then
                 ' Only one separator is allowed in the box.
                 e.Handled = True
             End If
@@ -318,7 +317,7 @@ Public Class frmMiesiac
             End If
             'Jeżeli wprowdzany znak jest '.' i w polu już jest jakikolwiek znak rozdzielacza dziesiątkowwgo zablokuj prawo wprowadznia więcej
             'jeden rozdzielacz dziesiątkowy ',' do pola tekstowego 
-            If e.KeyChar = "." And (TryCast(sender, TextBox)).Text.Contains(".") Then
+            If e.KeyChar = "." And temp.Text.Contains(".") Then
                 e.Handled = True
             End If
             'Jeżeli wprowdzany znak jest '.' i na pozycji pierwszego znaku w polu zablokuj prawo wprowadzenia znaku
@@ -369,7 +368,7 @@ Public Class frmMiesiac
         'Ustawienie listy na miesiące w Combo na styczeń
         cmbMiesiąc.SelectedIndex = 0
         'Ustawienie roku w okienku pola tkstowego na rok ustawiony wuz w Combo
-        txtRok.Text = frmKalkulatorWynagrodzeń.cmbRok.Text.ToString()
+        txtRok.Text = frmKalkulatorWynagrodzeń.cmbRok.Text
     End Sub
 
     Private Sub btnZatwierdz_Click(sender As Object, e As EventArgs) Handles btnZatwierdz.Click

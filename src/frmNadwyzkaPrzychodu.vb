@@ -8,16 +8,16 @@ Public Class frmNadwyzkaPrzychodu
             Double.TryParse(txtPrzychodZwolniony.Text, dblDotychczasowyPrzychod)
             dblDotychczasowyPrzychod = Math.Round(dblDotychczasowyPrzychod, 2, MidpointRounding.AwayFromZero)
         Else
-            dblDotychczasowyPrzychod = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+            dblDotychczasowyPrzychod = 0
         End If
 
         ' The total of gross pay, additional PPK income, additional ZUS and earlier exempt income
         ' is compared with the limit. At or below the limit the dialog stays open.
         If Math.Round(dblBrutto + dblDodatkowyPrzychodPPK + dblDodatkowyZUS + dblDotychczasowyPrzychod, 2, MidpointRounding.AwayFromZero) <= dblPrógSkali Then
             MsgBox("Uwaga! Suma przychodów zwolnionych z podatku dochodowego z poprzednich okresów i wartości brutto bieżącego wynagrodzenia wraz z dodatkowym przychodem nie przekroczyła jeszcze progu limitu podatkowego dla " & _
-                   frmKalkulatorWynagrodzeń.cmbRok.Text.ToString & " roku.")
+                   frmKalkulatorWynagrodzeń.cmbRok.Text & " roku.")
             ' A zero excess makes Cancel uncheck the limit box on the main form.
-            dblDochodPoPrzekroczeniu = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+            dblDochodPoPrzekroczeniu = 0
         Else
             ' For example, 6,000.00 + 0 + 0 + 7,000.00 against a limit of 10,000.00 gives 3,000.00
             ' taxable excess.
@@ -30,10 +30,10 @@ Public Class frmNadwyzkaPrzychodu
 
     Private Sub frmNadwyzkaPrzychodu_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Cleared on every opening so a value from an earlier run cannot reach Cancel.
-        dblDochodPoPrzekroczeniu = Math.Round(0, 0, MidpointRounding.AwayFromZero)
+        dblDochodPoPrzekroczeniu = 0
 
         lblLimitRoczny.Text = dblPrógSkali.ToString("n2")
-        lblLimit.Text = "Limit roczny za " & frmKalkulatorWynagrodzeń.cmbRok.Text.ToString & " rok"
+        lblLimit.Text = "Limit roczny za " & frmKalkulatorWynagrodzeń.cmbRok.Text & " rok"
         ' The input is still empty here, so this excess comes from the current month alone.
         If Math.Round(dblBrutto + dblDodatkowyPrzychodPPK + dblDodatkowyZUS - dblPrógSkali, 2, MidpointRounding.AwayFromZero) > 0 Then
             lblNadwyzka.Text = Math.Round(dblBrutto + dblDodatkowyPrzychodPPK + dblDodatkowyZUS - dblPrógSkali, 2, MidpointRounding.AwayFromZero).ToString("n2")
@@ -70,7 +70,7 @@ Public Class frmNadwyzkaPrzychodu
                 e.KeyChar = ","
             End If
 
-            If e.KeyChar = "," And (TryCast(sender, TextBox)).Text.Contains(",") Then  'dopuszczenie tylko jednego separatora
+            If e.KeyChar = "," And txtTekst.Text.Contains(",") Then  'dopuszczenie tylko jednego separatora
                 e.Handled = True
             End If
 
@@ -109,7 +109,7 @@ Public Class frmNadwyzkaPrzychodu
                 e.KeyChar = "."
             End If
 
-            If e.KeyChar = "." And (TryCast(sender, TextBox)).Text.Contains(".") Then  'dopuszczenie tylko jednego separatora
+            If e.KeyChar = "." And txtTekst.Text.Contains(".") Then  'dopuszczenie tylko jednego separatora
                 e.Handled = True
             End If
 
@@ -149,7 +149,7 @@ Public Class frmNadwyzkaPrzychodu
             Double.TryParse(txtPrzychodZwolniony.Text, dblDotychczasowyPrzychod)
             dblDotychczasowyPrzychod = Math.Round(dblDotychczasowyPrzychod, 2, MidpointRounding.AwayFromZero)
         Else
-            dblDotychczasowyPrzychod = Math.Round(0, 2, MidpointRounding.AwayFromZero)
+            dblDotychczasowyPrzychod = 0
         End If
 
         ' Clearing the text raises TextChanged again with an empty value, which resets the amount

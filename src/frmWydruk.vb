@@ -14,26 +14,26 @@ Public Class frmWydruk
         txtPracodawca.Text = strPracodawca
 
         'Pracownik
-        lblBrutto.Text = Format(dblBrutto, "n2").ToString
-        lblWynagrodzenieChorobowe.Text = Format(dblWynagrodzenieChorobowe, "n2").ToString
-        lblEmerytalne.Text = Format(dblUbezpieczenieEmerytalne, "n2").ToString
-        lblRentowe.Text = Format(dblUbezpieczenieRentowe, "n2").ToString
-        lblChorobowe.Text = Format(dblUbezpieczenieChorobowe, "n2").ToString
-        lblZdrowotne.Text = Format(dblUbezpieczenieZdrowotne, "n2").ToString
-        lblKUP.Text = Format(dblKwotaKUP, "n2").ToString
-        lblDochód.Text = Format(dblDochod, "n2").ToString
-        lblZaliczka.Text = Format(dblPDOFDoZaplaty, "n2").ToString
-        lblPPKPracownika.Text = Format(dblPPKPracownika, "n2").ToString
-        lblNetto.Text = Format(dblNetto, "n2").ToString
+        lblBrutto.Text = Format(dblBrutto, "n2")
+        lblWynagrodzenieChorobowe.Text = Format(dblWynagrodzenieChorobowe, "n2")
+        lblEmerytalne.Text = Format(dblUbezpieczenieEmerytalne, "n2")
+        lblRentowe.Text = Format(dblUbezpieczenieRentowe, "n2")
+        lblChorobowe.Text = Format(dblUbezpieczenieChorobowe, "n2")
+        lblZdrowotne.Text = Format(dblUbezpieczenieZdrowotne, "n2")
+        lblKUP.Text = Format(dblKwotaKUP, "n2")
+        lblDochód.Text = Format(dblDochod, "n2")
+        lblZaliczka.Text = Format(dblPDOFDoZaplaty, "n2")
+        lblPPKPracownika.Text = Format(dblPPKPracownika, "n2")
+        lblNetto.Text = Format(dblNetto, "n2")
 
         'Pracodawca - łączne koszty przepisane z okna głównego, gdzie liczy je Wylicz
-        lblEmerytalnePracod.Text = Format(dblUbezpieczenieEmerytalnePr, "n2").ToString
-        lblRentowePracod.Text = Format(dblUbezpieczenieRentowePr, "n2").ToString
-        lblWypadkowe.Text = Format(dblUbezpieczenieWypadkowe, "n2").ToString
-        lblFunduszPracy.Text = Format(dblFunduszPracy, "n2").ToString
-        lblFGŚP.Text = Format(dblFGSP, "n2").ToString
-        lblFunduszFEP.Text = Format(dblFEP, "n2").ToString
-        lblPPKPracodawcy.Text = Format(dblPPKPracodawcy, "n2").ToString
+        lblEmerytalnePracod.Text = Format(dblUbezpieczenieEmerytalnePr, "n2")
+        lblRentowePracod.Text = Format(dblUbezpieczenieRentowePr, "n2")
+        lblWypadkowe.Text = Format(dblUbezpieczenieWypadkowe, "n2")
+        lblFunduszPracy.Text = Format(dblFunduszPracy, "n2")
+        lblFGŚP.Text = Format(dblFGSP, "n2")
+        lblFunduszFEP.Text = Format(dblFEP, "n2")
+        lblPPKPracodawcy.Text = Format(dblPPKPracodawcy, "n2")
         lblKosztyRazem.Text = frmKalkulatorWynagrodzeń.lblKosztyRazem.Text
     End Sub
 
