@@ -414,22 +414,22 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
 
             'Ubezpieczenie emerytalne
-            dblUbezpieczenieEmerytalne = Math.Round(0.0976 * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
+            dblUbezpieczenieEmerytalne = Math.Round(dblStawkaEmerytalna * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
             lblEmerytalne.Text = Format(dblUbezpieczenieEmerytalne, "n2")
             ' The employer pays the same 9.76% as the employee. On 6000 that is 585.60 each.
-            dblUbezpieczenieEmerytalnePr = Math.Round(0.0976 * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
+            dblUbezpieczenieEmerytalnePr = Math.Round(dblStawkaEmerytalnaPr * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
             lblEmerytalnePracod.Text = Format(dblUbezpieczenieEmerytalnePr, "n2")
 
             'Ubezpieczenie rentowe
-            dblUbezpieczenieRentowe = Math.Round(0.015 * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
+            dblUbezpieczenieRentowe = Math.Round(dblStawkaRentowa * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
             lblRentowe.Text = Format(dblUbezpieczenieRentowe, "n2")
             ' The employer's disability rate is 6.5% and the employee's is 1.5%. On 6000 that is
             ' 390.00 against 90.00.
-            dblUbezpieczenieRentowePr = Math.Round(0.065 * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
+            dblUbezpieczenieRentowePr = Math.Round(dblStawkaRentowaPr * dblPodstawaUbezpieczeniaEmerytRent, 2, MidpointRounding.AwayFromZero)
             lblRentowePracod.Text = Format(dblUbezpieczenieRentowePr, "n2")
 
             'Ubezpieczenie chorobowe
-            dblUbezpieczenieChorobowe = Math.Round(0.0245 * dblPodstawaChorobowego, 2, MidpointRounding.AwayFromZero)
+            dblUbezpieczenieChorobowe = Math.Round(dblStawkaChorobowa * dblPodstawaChorobowego, 2, MidpointRounding.AwayFromZero)
             lblChorobowe.Text = Format(dblUbezpieczenieChorobowe, "n2")
 
             'Ubezpieczenie wypadkowe pracodawcy
@@ -476,11 +476,11 @@ Partial Public Class frmKalkulatorWynagrodzeń
             End If
             lblPodstawaZdrowotnego.Text = Format(dblPodstawaUbezpieczeniaZdrowotnego, "n2")
 
-            dblUbezpieczenieZdrowotne = Math.Round(0.09 * dblPodstawaUbezpieczeniaZdrowotnego, 2, MidpointRounding.AwayFromZero)
+            dblUbezpieczenieZdrowotne = Math.Round(dblStawkaZdrowotna * dblPodstawaUbezpieczeniaZdrowotnego, 2, MidpointRounding.AwayFromZero)
             lblZdrowotne.Text = Format(dblUbezpieczenieZdrowotne, "n2")
             ' Only 7.75% of the same base is deducted from tax, while 9% is paid. With a base of
             ' 5177.40 this is 401.25.
-            dblUbezpieczenieZdrowotneOdliczane = Math.Round(0.0775 * dblPodstawaUbezpieczeniaZdrowotnego, 2, MidpointRounding.AwayFromZero)
+            dblUbezpieczenieZdrowotneOdliczane = Math.Round(dblStawkaZdrowotnaOdliczana * dblPodstawaUbezpieczeniaZdrowotnego, 2, MidpointRounding.AwayFromZero)
 
 
 
@@ -493,12 +493,12 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 dblPodstawaFunduszy = 0
             End If
             If chbFunduszPracy.Checked = True Then
-                dblFunduszPracy = Math.Round(0.0245 * dblPodstawaFunduszy, 2, MidpointRounding.AwayFromZero)
+                dblFunduszPracy = Math.Round(dblStawkaFP * dblPodstawaFunduszy, 2, MidpointRounding.AwayFromZero)
             Else
                 dblFunduszPracy = 0
             End If
             If chbFundGwarŚwiadPrac.Checked = True Then
-                dblFGSP = Math.Round(0.001 * dblPodstawaFunduszy, 2, MidpointRounding.AwayFromZero)
+                dblFGSP = Math.Round(dblStawkaFGSP * dblPodstawaFunduszy, 2, MidpointRounding.AwayFromZero)
             Else
                 dblFGSP = 0
             End If
@@ -519,7 +519,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 dblPodstawaFEP = 0
             End If
             lblPodstawaFunduszFEP.Text = Format(dblPodstawaFEP, "n2")
-            dblFEP = Math.Round(0.015 * dblPodstawaFEP, 2, MidpointRounding.AwayFromZero)
+            dblFEP = Math.Round(dblStawkaFEP * dblPodstawaFEP, 2, MidpointRounding.AwayFromZero)
             lblFunduszFEP.Text = Format(dblFEP, "n2")
 
             'PPK

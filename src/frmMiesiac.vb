@@ -229,7 +229,7 @@ Public Class frmMiesiac
         Dim temp As TextBox = DirectCast(sender, TextBox)
 
         'Jak pole wyboru rozdzielacza dziesiątkowego jest ','
-        If e.KeyChar = ChrW(8) Then ' <== Backspace character
+        If e.KeyChar = ChrW(Keys.Back) Then ' <== Backspace character
             ' Backspace je ok - zezwól na usunięcie ostatniego znaku z pola tekstowego
             e.Handled = False
         ElseIf strDecimalSeparator = "," Then

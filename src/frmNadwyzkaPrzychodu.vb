@@ -58,7 +58,7 @@ Public Class frmNadwyzkaPrzychodu
         Dim txtTekst As TextBox = sender
 
         ' Backspace is let through before any other rule can block it.
-        If AscW(e.KeyChar) = 8 Then
+        If e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
             Exit Sub
         End If
