@@ -51,7 +51,6 @@ Module Zmienne
     Public Znacznikformy As Integer = 0
     Public dblWynagrodzenieMin As Double
 
-    'NOWE ZMIENNE
     Public Brutto, dblPrógSkali, PierwszyProgSkali, Stopa, Stawka As Double
     Public RokSprawdzenie As Integer
 

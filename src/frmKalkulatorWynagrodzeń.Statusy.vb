@@ -1,8 +1,6 @@
 Partial Public Class frmKalkulatorWynagrodzeń
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
 #Region "  Obsługa zmiany statutu niektórych osób"
 
     ''' <summary>

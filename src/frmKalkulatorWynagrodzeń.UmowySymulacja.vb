@@ -1,4 +1,3 @@
-Imports Microsoft.VisualBasic.PowerPacks
 Imports System.Windows.Forms
 
 Partial Public Class frmKalkulatorWynagrodzeń
