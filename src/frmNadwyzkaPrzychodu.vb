@@ -65,7 +65,7 @@ Public Class frmNadwyzkaPrzychodu
 
         'ograniczenie dotyczące separatora
         If strSeparator = "," Then
-            ' Either key gives the culture's separator, so CDbl can parse it.
+            ' Either key gives the culture's separator, so Double.TryParse can parse it.
             If e.KeyChar = "." Then   'zamiana separatora z . na ,
                 e.KeyChar = ","
             End If
